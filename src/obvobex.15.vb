@@ -33,6 +33,10 @@ Partial Public Class obvobex
         End If
     End Function
 
+    Private Function brasafen(ByVal palabra As String, ByVal texto As String)
+        Return sebastian(palabra, texto)
+    End Function
+
     Public Sub abre_archivo_proyecto_125(ByVal texto As String, ByVal ruta As String)
         controles_deshabilitados = True
         Dim B, C, A As Integer

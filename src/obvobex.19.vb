@@ -642,6 +642,10 @@ Partial Public Class obvobex
 
     End Function
 
+    Private Function sebastian_string(ByVal palabra As String, ByVal texto As String)
+        Return brasafen_string(palabra, texto)
+    End Function
+
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         Dim proyecto_anterior As String = proyecto
         ' The project text is rebuilt first so the file gets the current state.

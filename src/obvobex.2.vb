@@ -118,6 +118,18 @@ Partial Public Class obvobex
     ''' it is out of range for those arrays.
     ''' </summary>
     Public numeromaximodesubbajos As Integer = 16
+    ''' <summary>
+    ''' Upper bound 16 of speaker() and the line array control arrays.
+    ''' </summary>
+    Public numeromaximodealtavoces As Integer = 16
+    ''' <summary>
+    ''' Current number of cabinets, as set in numerodeclusters.
+    ''' </summary>
+    Public ReadOnly Property numerodealtavoces As Integer
+        Get
+            Return CInt(numerodeclusters.Value)
+        End Get
+    End Property
 
 #End Region
 

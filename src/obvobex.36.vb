@@ -1448,7 +1448,7 @@ Partial Public Class obvobex
         ' loop above lists bands 1 to 31 by hand, so changing the number of bands means changing
         ' both.
         For z = 1 To la112a.reductor.numero_de_frecuencias
-            For x = 1 To 36
+            For x As Integer = 1 To 36
                 ' Only the first index 1 is mirrored. Steps 0 to 36 are read and never written
                 ' here, so the source half is left as the shift loop made it.
                 la112a.reductor.reduccion(1, z, 36 + x) = la112a.reductor.reduccion(1, z, 36 - x)

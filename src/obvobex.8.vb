@@ -3,13 +3,6 @@ Imports System.Math
 Partial Public Class obvobex
     Inherits System.Windows.Forms.Form
 
-    Public lapiz_array, lapiz_sub, lapiz_superficies, lapiz_lineas, lapiz_humanos, _
-        lapiz_microfonos As Pen, _
-        lapiz_cuadradito_seleccion As Pen
-
-
-    Private colornps() As Color, _
-    colorescambiados() As Color
 
     ''' <summary>
     ''' 1 selects white and 2 selects black; any other value leaves every pen unchanged. The

@@ -1,0 +1,6 @@
+''' <summary>
+''' Cabinet editor window.
+''' </summary>
+Public Class crearcaja
+
+End Class

@@ -321,17 +321,17 @@ Partial Public Class obvobex
         texto_reducido = texto.Substring(lugar + 19, despues - lugar - 19)
         line_array.rotacion = Val(texto_reducido)
         ' The array is placed using the stored coordinates of speaker 1.
-        line_array.ubicacion.X = brasafen("xspeaker" + 1.ToString + "_", texto)
-        line_array.ubicacion.Y = brasafen("yspeaker" + 1.ToString + "_", texto)
+        line_array.ubicacion.X = sebastian("xspeaker" + 1.ToString + "_", texto)
+        line_array.ubicacion.Y = sebastian("yspeaker" + 1.ToString + "_", texto)
         'los angulos relativos de cada altavoz
         For i = 1 To arrayelipsis.numeromaximodealtavoces
-            line_array.speaker(i).imagen.rotacion_propia = brasafen("rotacionspeakermostrable" + i.ToString + "_", texto)
-            line_array.speaker(i).gain = brasafen("gainspeaker" + i.ToString + "_", texto)
-            line_array.speaker(i).delay = brasafen("delayspeaker" + i.ToString + "_", texto)
+            line_array.speaker(i).imagen.rotacion_propia = sebastian("rotacionspeakermostrable" + i.ToString + "_", texto)
+            line_array.speaker(i).gain = sebastian("gainspeaker" + i.ToString + "_", texto)
+            line_array.speaker(i).delay = sebastian("delayspeaker" + i.ToString + "_", texto)
             ' Every speaker gets the same master gain and delay, and the master controls further
             ' down read them back from speaker 1.
-            line_array.speaker(i).gain_master = brasafen("gain_master_array", texto)
-            line_array.speaker(i).delay_master = brasafen("delay_master_array", texto)
+            line_array.speaker(i).gain_master = sebastian("gain_master_array", texto)
+            line_array.speaker(i).delay_master = sebastian("delay_master_array", texto)
 
         Next
         ' This runs after all the per-speaker angles are set, so the array points are built from
@@ -340,23 +340,23 @@ Partial Public Class obvobex
         actualizarcoordenadas_array()
         ' recupera las ubicaciones de los subs
         For i = 1 To Me.numeromaximodesubbajos ' extrae y asigna las coordenadas de mis bafles
-            Me.subbajo(i).imagen.ubicacion.X = brasafen("ubicacionsubx" + i.ToString + "_", texto)
-            Me.subbajo(i).imagen.ubicacion.Y = brasafen("ubicacionsuby" + i.ToString + "_", texto)
-            Me.subbajo(i).imagen.rotacion = brasafen("rotacionsub" + i.ToString, texto)
-            Me.subbajo(i).gain = brasafen("gainsub" + i.ToString, texto)
-            Me.subbajo(i).delay = brasafen("delaysub" + i.ToString, texto)
-            Me.subbajo(i).gain_master = brasafen("gain_master_sub", texto)
-            Me.subbajo(i).delay_master = brasafen("delay_master_sub", texto)
+            Me.subbajo(i).imagen.ubicacion.X = sebastian("ubicacionsubx" + i.ToString + "_", texto)
+            Me.subbajo(i).imagen.ubicacion.Y = sebastian("ubicacionsuby" + i.ToString + "_", texto)
+            Me.subbajo(i).imagen.rotacion = sebastian("rotacionsub" + i.ToString, texto)
+            Me.subbajo(i).gain = sebastian("gainsub" + i.ToString, texto)
+            Me.subbajo(i).delay = sebastian("delaysub" + i.ToString, texto)
+            Me.subbajo(i).gain_master = sebastian("gain_master_sub", texto)
+            Me.subbajo(i).delay_master = sebastian("delay_master_sub", texto)
         Next
         ' las ubicaciones de los mics
         For i = 1 To 10
-            mic(i).x = brasafen("ubicacionmicx" + i.ToString + "_", texto)
-            mic(i).y = brasafen("ubicacionmicy" + i.ToString + "_", texto)
+            mic(i).x = sebastian("ubicacionmicx" + i.ToString + "_", texto)
+            mic(i).y = sebastian("ubicacionmicy" + i.ToString + "_", texto)
             mxx(i).Value = mic(i).x
             myy(i).Value = mic(i).y
         Next
         'recupera la frecuencia del crossover
-        cajafrecuencia.Value = brasafen("frecuencia", texto)
+        cajafrecuencia.Value = sebastian("frecuencia", texto)
         lugar = texto.IndexOf("colores", extraedor)
         texto_reducido = texto.Substring(lugar + 7, 1)
         ' Only a "1" right after "colores" marks the colors as changed; the reset above leaves
@@ -381,33 +381,33 @@ Partial Public Class obvobex
         blocdenotas.Text = texto_reducido
         ' recupera las lineas dibujadas
         ' recupera el numero de lineas
-        numerodelineas = brasafen("numero_de_lineas", texto)
+        numerodelineas = sebastian("numero_de_lineas", texto)
         ' Only the first numero_de_lineas slots are read. The rest keep the estado False set
         ' during the reset.
         For i = 1 To numerodelineas
-            linea(i).x1 = brasafen("lineasx1_" + i.ToString + "_", texto)
-            linea(i).y1 = brasafen("lineasy1_" + i.ToString + "_", texto)
-            linea(i).x2 = brasafen("lineasx2_" + i.ToString + "_", texto)
-            linea(i).y2 = brasafen("lineasy2_" + i.ToString + "_", texto)
-            linea(i).estado = brasafen("lineaestado" + i.ToString, texto)
+            linea(i).x1 = sebastian("lineasx1_" + i.ToString + "_", texto)
+            linea(i).y1 = sebastian("lineasy1_" + i.ToString + "_", texto)
+            linea(i).x2 = sebastian("lineasx2_" + i.ToString + "_", texto)
+            linea(i).y2 = sebastian("lineasy2_" + i.ToString + "_", texto)
+            linea(i).estado = sebastian("lineaestado" + i.ToString, texto)
         Next
         ' recupera los humanos
         For i = 1 To 50
-            humano(i).x = brasafen("humanosx" + i.ToString + "_", texto)
-            humano(i).y = brasafen("humanosy" + i.ToString + "_", texto)
-            humano(i).estado = brasafen("humanosestado" + i.ToString, texto)
+            humano(i).x = sebastian("humanosx" + i.ToString + "_", texto)
+            humano(i).y = sebastian("humanosy" + i.ToString + "_", texto)
+            humano(i).estado = sebastian("humanosestado" + i.ToString, texto)
         Next
         ' All 50 human slots are read, whatever the stored count is.
-        numero_de_humanos = brasafen("numero_de_humanos", texto)
+        numero_de_humanos = sebastian("numero_de_humanos", texto)
         'recupera las superficies del piso
         For i = 1 To 5
-            piso(i).p1.x = brasafen("ubicacionpisox1_" + i.ToString + "_", texto)
-            piso(i).p1.y = brasafen("ubicacionpisoy1_" + i.ToString + "_", texto)
-            piso(i).p2.x = brasafen("ubicacionpisox2_" + i.ToString + "_", texto)
-            piso(i).p2.y = brasafen("ubicacionpisoy2_" + i.ToString + "_", texto)
-            piso(i).estado = brasafen("estadopiso" + i.ToString, texto)
+            piso(i).p1.x = sebastian("ubicacionpisox1_" + i.ToString + "_", texto)
+            piso(i).p1.y = sebastian("ubicacionpisoy1_" + i.ToString + "_", texto)
+            piso(i).p2.x = sebastian("ubicacionpisox2_" + i.ToString + "_", texto)
+            piso(i).p2.y = sebastian("ubicacionpisoy2_" + i.ToString + "_", texto)
+            piso(i).estado = sebastian("estadopiso" + i.ToString, texto)
         Next
-        numerodesuperficies = brasafen("numerodesuperficies", texto)
+        numerodesuperficies = sebastian("numerodesuperficies", texto)
         piso(1).actualizar_valores()
         maneja_valores_versus_colores_tabla_nps()
         'actualiza todos los puntos de los humanos.

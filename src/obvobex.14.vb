@@ -460,7 +460,7 @@ Partial Public Class obvobex
 
 
 
-        elije_modelo_de_array.Text = sebastian_string("tipo_de_array", texto)
+        elije_modelo_de_array.Text = brasafen_string("tipo_de_array", texto)
 
         If Not (sebastian("line_array.numero_de_subbajos", texto)).Equals("error") Then
             line_array.numero_de_subbajos = sebastian("line_array.numero_de_subbajos", texto)
@@ -492,7 +492,7 @@ Partial Public Class obvobex
 
         For i1 = 1 To numeromaximodesubbajos
             ' A missing model key returns "error", and that slot is then shown as "BS-218".
-            modelo_sub(i1).Text = sebastian_string("modelo_subbajo" & i1 & "_", texto)
+            modelo_sub(i1).Text = brasafen_string("modelo_subbajo" & i1 & "_", texto)
             If modelo_sub(i1).Text = "error" Then
                 modelo_sub(i1).Text = "BS-218"
             End If

@@ -33,10 +33,6 @@ Partial Public Class obvobex
         End If
     End Function
 
-    Private Function brasafen(ByVal palabra As String, ByVal texto As String)
-        Return sebastian(palabra, texto)
-    End Function
-
     Public Sub abre_archivo_proyecto_125(ByVal texto As String, ByVal ruta As String)
         controles_deshabilitados = True
         Dim B, C, A As Integer
@@ -154,36 +150,36 @@ Partial Public Class obvobex
         Numero = texto.Substring(B + 19, C - B - 19)
         line_array.rotacion = Val(Numero)
 
-        line_array.estado = brasafen("line_array_estado", texto)
-        line_array.ubicacion.X = brasafen("line_array_ubicacion_x", texto)
-        line_array.ubicacion.Y = brasafen("line_array_ubicacion_y", texto)
-        line_array.numero_de_speakers = brasafen("line_array_numero_de_speakers", texto)
+        line_array.estado = sebastian("line_array_estado", texto)
+        line_array.ubicacion.X = sebastian("line_array_ubicacion_x", texto)
+        line_array.ubicacion.Y = sebastian("line_array_ubicacion_y", texto)
+        line_array.numero_de_speakers = sebastian("line_array_numero_de_speakers", texto)
         For i = 1 To line_array.numero_maximo_de_speakers
-            line_array.speaker(i).imagen.rotacion_propia = brasafen("rotacionspeakermostrable" & i & "_", texto)
+            line_array.speaker(i).imagen.rotacion_propia = sebastian("rotacionspeakermostrable" & i & "_", texto)
 
             ' A result of "error" means the key is absent, and the default after Else is used.
-            If Not brasafen("line_array.speaker(" & i & ").gain", texto).Equals("error") Then
-                line_array.speaker(i).gain = brasafen("line_array.speaker(" & i & ").gain", texto)
+            If Not sebastian("line_array.speaker(" & i & ").gain", texto).Equals("error") Then
+                line_array.speaker(i).gain = sebastian("line_array.speaker(" & i & ").gain", texto)
             Else
                 line_array.speaker(i).gain = 0
             End If
-            If Not brasafen("line_array.speaker(" & i & ").delay", texto).Equals("error") Then
-                line_array.speaker(i).delay = brasafen("line_array.speaker(" & i & ").delay", texto)
+            If Not sebastian("line_array.speaker(" & i & ").delay", texto).Equals("error") Then
+                line_array.speaker(i).delay = sebastian("line_array.speaker(" & i & ").delay", texto)
             Else
                 line_array.speaker(i).delay = 0
             End If
-            If Not brasafen("line_array.speaker(" & i & ").gain_master", texto).Equals("error") Then
-                line_array.speaker(i).gain_master = brasafen("line_array.speaker(" & i & ").gain_master", texto)
+            If Not sebastian("line_array.speaker(" & i & ").gain_master", texto).Equals("error") Then
+                line_array.speaker(i).gain_master = sebastian("line_array.speaker(" & i & ").gain_master", texto)
             Else
                 line_array.speaker(i).gain_master = 0
             End If
-            If Not brasafen("line_array.speaker(" & i & ").delay_master", texto).Equals("error") Then
-                line_array.speaker(i).delay_master = brasafen("line_array.speaker(" & i & ").delay_master", texto)
+            If Not sebastian("line_array.speaker(" & i & ").delay_master", texto).Equals("error") Then
+                line_array.speaker(i).delay_master = sebastian("line_array.speaker(" & i & ").delay_master", texto)
             Else
                 line_array.speaker(i).delay_master = 0
             End If
-            If Not brasafen("line_array.speaker(" & i & ").mute", texto).Equals("error") Then
-                line_array.speaker(i).mute = brasafen("line_array.speaker(" & i & ").mute", texto)
+            If Not sebastian("line_array.speaker(" & i & ").mute", texto).Equals("error") Then
+                line_array.speaker(i).mute = sebastian("line_array.speaker(" & i & ").mute", texto)
             Else
                 line_array.speaker(i).mute = 1
             End If
@@ -195,28 +191,28 @@ Partial Public Class obvobex
         For i = 1 To numeromaximodesubbajos
             ' The trailing "_" ends the index, so the key for 1 cannot match inside the one for
             ' 10.
-            subbajo(i).imagen.ubicacion.X = brasafen("ubicacionsubx" & i & "_", texto)
-            subbajo(i).imagen.ubicacion.Y = brasafen("ubicacionsuby" & i & "_", texto)
-            subbajo(i).imagen.rotacion = brasafen("rotacionsub" & i, texto)
-            subbajo(i).gain = brasafen("gainsub" & i, texto)
-            subbajo(i).delay = brasafen("delaysub" & i, texto)
+            subbajo(i).imagen.ubicacion.X = sebastian("ubicacionsubx" & i & "_", texto)
+            subbajo(i).imagen.ubicacion.Y = sebastian("ubicacionsuby" & i & "_", texto)
+            subbajo(i).imagen.rotacion = sebastian("rotacionsub" & i, texto)
+            subbajo(i).gain = sebastian("gainsub" & i, texto)
+            subbajo(i).delay = sebastian("delaysub" & i, texto)
             ' Every sub reads the same master keys, so all subs share one master gain and delay.
             ' The master boxes below show sub 1's value.
-            subbajo(i).gain_master = brasafen("gain_master_sub", texto)
-            subbajo(i).delay_master = brasafen("delay_master_sub", texto)
+            subbajo(i).gain_master = sebastian("gain_master_sub", texto)
+            subbajo(i).delay_master = sebastian("delay_master_sub", texto)
             subbajo(i).imagen.actualizar_puntos()
         Next
 
         For i = 1 To 10
-            mic(i).x = brasafen("ubicacionmicx" & i & "_", texto)
-            mic(i).y = brasafen("ubicacionmicy" & i & "_", texto)
+            mic(i).x = sebastian("ubicacionmicx" & i & "_", texto)
+            mic(i).y = sebastian("ubicacionmicy" & i & "_", texto)
             ' NumericUpDown.Value throws ArgumentOutOfRangeException outside Minimum..Maximum, so
             ' stored values must fit each control's range. The same applies to the box writes
             ' below.
             mxx(i).Value = mic(i).x
             myy(i).Value = mic(i).y
         Next
-        cajafrecuencia.Value = brasafen("frecuencia", texto)
+        cajafrecuencia.Value = sebastian("frecuencia", texto)
 
         B = texto.IndexOf("colores", A)
         Numero = texto.Substring(B + 7, 1)
@@ -241,54 +237,54 @@ Partial Public Class obvobex
         blocdenotas.Text = Numero
 
         'aqui se recargan las lineas de medicion
-        numerodelineas = brasafen("numero_de_lineas", texto)
+        numerodelineas = sebastian("numero_de_lineas", texto)
         For i = 1 To numerodelineas
-            linea(i).x1 = brasafen("lineasx1_" & i & "_", texto)
-            linea(i).y1 = brasafen("lineasy1_" & i & "_", texto)
-            linea(i).x2 = brasafen("lineasx2_" & i & "_", texto)
-            linea(i).y2 = brasafen("lineasy2_" & i & "_", texto)
-            linea(i).estado = brasafen("lineaestado" & i, texto)
+            linea(i).x1 = sebastian("lineasx1_" & i & "_", texto)
+            linea(i).y1 = sebastian("lineasy1_" & i & "_", texto)
+            linea(i).x2 = sebastian("lineasx2_" & i & "_", texto)
+            linea(i).y2 = sebastian("lineasy2_" & i & "_", texto)
+            linea(i).estado = sebastian("lineaestado" & i, texto)
         Next
 
         'aqui se hacen los humanos
         For i = 1 To 50
-            humano(i).x = brasafen("humanosx" & i & "_", texto)
-            humano(i).y = brasafen("humanosy" & i & "_", texto)
-            humano(i).estado = brasafen("humanosestado" & i, texto)
+            humano(i).x = sebastian("humanosx" & i & "_", texto)
+            humano(i).y = sebastian("humanosy" & i & "_", texto)
+            humano(i).estado = sebastian("humanosestado" & i, texto)
         Next
 
-        numero_de_humanos = brasafen("numero_de_humanos", texto)
+        numero_de_humanos = sebastian("numero_de_humanos", texto)
 
         For i = 1 To numero_maximo_de_superficies
-            If Not brasafen("ubicacionpisox1_" & i & "_", texto).Equals("error") Then
-                piso(i).p1.x = brasafen("ubicacionpisox1_" & i & "_", texto)
+            If Not sebastian("ubicacionpisox1_" & i & "_", texto).Equals("error") Then
+                piso(i).p1.x = sebastian("ubicacionpisox1_" & i & "_", texto)
             Else
                 piso(i).p1.x = 0
             End If
-            If Not brasafen("ubicacionpisoy1_" & i & "_", texto).Equals("error") Then
-                piso(i).p1.y = brasafen("ubicacionpisoy1_" & i & "_", texto)
+            If Not sebastian("ubicacionpisoy1_" & i & "_", texto).Equals("error") Then
+                piso(i).p1.y = sebastian("ubicacionpisoy1_" & i & "_", texto)
             Else
                 piso(i).p1.y = 0
             End If
-            If Not brasafen("ubicacionpisox2_" & i & "_", texto).Equals("error") Then
-                piso(i).p2.x = brasafen("ubicacionpisox2_" & i & "_", texto)
+            If Not sebastian("ubicacionpisox2_" & i & "_", texto).Equals("error") Then
+                piso(i).p2.x = sebastian("ubicacionpisox2_" & i & "_", texto)
             Else
                 piso(i).p2.x = 0
             End If
-            If Not brasafen("ubicacionpisoy2_" & i & "_", texto).Equals("error") Then
-                piso(i).p2.y = brasafen("ubicacionpisoy2_" & i & "_", texto)
+            If Not sebastian("ubicacionpisoy2_" & i & "_", texto).Equals("error") Then
+                piso(i).p2.y = sebastian("ubicacionpisoy2_" & i & "_", texto)
             Else
                 piso(i).p2.y = 0
             End If
-            If Not brasafen("estadopiso" & i, texto).Equals("error") Then
-                piso(i).estado = brasafen("estadopiso" & i, texto)
+            If Not sebastian("estadopiso" & i, texto).Equals("error") Then
+                piso(i).estado = sebastian("estadopiso" & i, texto)
             Else
                 piso(i).estado = False
             End If
 
         Next
-        If Not brasafen("numerodesuperficies", texto).Equals("error") Then
-            numerodesuperficies = brasafen("numerodesuperficies", texto)
+        If Not sebastian("numerodesuperficies", texto).Equals("error") Then
+            numerodesuperficies = sebastian("numerodesuperficies", texto)
         Else
             numerodesuperficies = 0
         End If
@@ -345,8 +341,8 @@ Partial Public Class obvobex
 
         ' A missing key puts the text "error" straight into the box.
         elije_modelo_de_array.Text = brasafen_string("tipo_de_array", texto)
-        If Not brasafen("line_array.numero_de_subbajos", texto).Equals("error") Then
-            line_array.numero_de_subbajos = brasafen("line_array.numero_de_subbajos", texto)
+        If Not sebastian("line_array.numero_de_subbajos", texto).Equals("error") Then
+            line_array.numero_de_subbajos = sebastian("line_array.numero_de_subbajos", texto)
         Else
             line_array.numero_de_subbajos = 0
         End If
@@ -356,11 +352,11 @@ Partial Public Class obvobex
         controles_deshabilitados = True
 
         For i = 1 To line_array.numero_maximo_de_speakers
-            line_array.speaker(i).imagen.rotacion_propia = brasafen("line_array_speaker_rotacion_propia" & i & "_", texto)
+            line_array.speaker(i).imagen.rotacion_propia = sebastian("line_array_speaker_rotacion_propia" & i & "_", texto)
             rotaciones(i).Text = line_array.speaker(i).imagen.rotacion_propia
         Next
 
-        line_array.rotacion = brasafen("line_array_rotacion", texto)
+        line_array.rotacion = sebastian("line_array_rotacion", texto)
 
         line_array.actualizar_puntos()
         actualizarcoordenadas_array()

@@ -524,8 +524,8 @@ Partial Public Class obvobex
         vamos_a_revisar_settings.Close()
 
         'revisa si hay idioma
-        If sebastian_string("idioma", configuraciones) <> "error" Then
-            configuraciones_cadena = sebastian_string("idioma", configuraciones)
+        If brasafen_string("idioma", configuraciones) <> "error" Then
+            configuraciones_cadena = brasafen_string("idioma", configuraciones)
 
             ' Any value other than "ingles" selects Spanish.
             If configuraciones_cadena = "ingles" Then
@@ -640,10 +640,6 @@ Partial Public Class obvobex
 
         Return Val(Microsoft.VisualBasic.Replace(cadena_arreglo_string, ",", ".", 1, -1))
 
-    End Function
-
-    Private Function sebastian_string(ByVal palabra As String, ByVal texto As String)
-        Return brasafen_string(palabra, texto)
     End Function
 
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click

@@ -8,6 +8,8 @@ Friend Module Programa
 
     Function Abrir() As obvobex
         MyProject.Forms.obvobex = Nothing
+        ' Load appends the subwoofer catalogue, as the program does once per run.
+        Modelos.numeroDeModelosSub = 0
         Dim f = MyProject.Forms.obvobex
         f.Show()
         Application.DoEvents()

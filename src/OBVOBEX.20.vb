@@ -165,6 +165,8 @@ Partial Public Class obvobex
         anglaseg4(5) = 6
         anglaseg4(6) = 7.5
 
+        speaker(1).x = speaker(1).imagen.ubicacion.X
+        speaker(1).y = speaker(1).imagen.ubicacion.Y
         For xii = 1 To 15
             ' Straightens the array from speaker(1) before counting and searching. The loop stops
             ' at 15 because it writes xii + 1.

@@ -78,7 +78,7 @@ Partial Public Class obvobex
 
 
                 'borrar todas las superficies
-                For a = 1 To 5
+                For a = numerodesuperficies To 1 Step -1
                     If piso(a).p1.x > xapreta And piso(a).p1.x < xahora And piso(a).p2.x > xapreta And piso(a).p2.x < xahora _
                     And piso(a).p1.y < yapreta And piso(a).p1.y > yahora And piso(a).p2.y < yapreta And piso(a).p2.y > yahora Then borrar_superficie(a)
                 Next

@@ -33,7 +33,8 @@ Partial Public Class obvobex
         frecorte.Value = 110
         ' The sixteen-slot speaker arrays (parlant, fases, mutes, delay, ganancia, rotaciones,
         ' coordenadax, coordenaday, speaker) share one index. Slot i holds the control or object
-        ' with suffix i, except rotaciones, whose slot i is ComboBox(i).
+        ' with suffix i, except rotaciones, whose slot i is ComboBox(i), and speaker, whose slot
+        ' i is box i of line_array.
         parlant(1) = altavocete1
         parlant(2) = altavocete2
         parlant(3) = altavocete3
@@ -460,23 +461,6 @@ Partial Public Class obvobex
         mic(8).color = System.Drawing.Color.CadetBlue
         mic(9).color = System.Drawing.Color.White
         mic(10).color = System.Drawing.Color.Lime
-
-        speaker(1) = altavozarray1
-        speaker(2) = altavozarray2
-        speaker(3) = altavozarray3
-        speaker(4) = altavozarray4
-        speaker(5) = altavozarray5
-        speaker(6) = altavozarray6
-        speaker(7) = altavozarray7
-        speaker(8) = altavozarray8
-        speaker(9) = altavozarray9
-        speaker(10) = altavozarray10
-        speaker(11) = altavozarray11
-        speaker(12) = altavozarray12
-        speaker(13) = altavozarray13
-        speaker(14) = altavozarray14
-        speaker(15) = altavozarray15
-        speaker(16) = altavozarray16
 
         ' Image is a reference type, so base refers to the very image PictureBox1 held at load
         ' time. Nothing here makes a copy.
@@ -975,6 +959,7 @@ Partial Public Class obvobex
         ' Needs Modelos.inicializar from the top of this method; without it subModel(1) is read
         ' before it is set up.
         line_array = New linearray
+        speaker = line_array.speaker
         line_array.modelSub = Modelos.subModel(1)
         asigna_array(la212a)
         ' modelo_sub has only slots 1 to 16 filled above. numeromaximodesubbajos must therefore
@@ -1010,7 +995,7 @@ Partial Public Class obvobex
         controles_deshabilitados = False
         ' Builds the default array shown on startup. It must come before
         ' seleccionar_colores_dibujo and variacion_respuesta_frecuencia, which work on it.
-        calculararrayinicial_creararray(3, 4, 6, "Zalvaria LA-205")
+        calculararrayinicial_creararray(3, 4, 6, "Zalvaria LA-205 + MB-118")
         seleccionar_colores_dibujo(1)
         variacion_respuesta_frecuencia()
         ' This step must stay after the default array, colours and frequency response are set up.

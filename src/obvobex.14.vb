@@ -284,8 +284,8 @@ Partial Public Class obvobex
             ' Assigning NumericUpDown.Value outside Minimum..Maximum throws
             ' ArgumentOutOfRangeException. Every value from the file must fit its control's range,
             ' and that applies to all the Value assignments below.
-            mxx(i1).Value = mic(i1).x
-            myy(i1).Value = mic(i1).y
+            mxx(i1).Value = mic(i1).x / unidad_de_medida
+            myy(i1).Value = mic(i1).y / unidad_de_medida
 
         Next
 
@@ -422,8 +422,8 @@ Partial Public Class obvobex
 
         Next
 
-        xsuperior.Value = line_array.ubicacion.X
-        ysuperior.Value = line_array.ubicacion.Y
+        xsuperior.Value = line_array.ubicacion.X / unidad_de_medida
+        ysuperior.Value = line_array.ubicacion.Y / unidad_de_medida
         numerodeclusters.Value = line_array.numero_de_speakers
         rotaciontotal.Value = line_array.rotacion
         ' The master controls show speaker 1's values, on the basis that all speakers share one
@@ -435,8 +435,8 @@ Partial Public Class obvobex
         'determinar los estados, coordenadax y coordenaday y rotacion del sub tanto su imaginito como su control
 
         For i1 As Integer = 1 To numeromaximodesubbajos
-            coordenadax_bajos(i1).Value = subbajo(i1).imagen.ubicacion.X
-            coordenaday_bajos(i1).Value = subbajo(i1).imagen.ubicacion.Y
+            coordenadax_bajos(i1).Value = subbajo(i1).imagen.ubicacion.X / unidad_de_medida
+            coordenaday_bajos(i1).Value = subbajo(i1).imagen.ubicacion.Y / unidad_de_medida
 
             If subbajo(i1).mute = 0 Then
                 mutes_bajos(i1).Image = bodega.muteon.Image

@@ -209,8 +209,8 @@ Partial Public Class obvobex
             ' NumericUpDown.Value throws ArgumentOutOfRangeException outside Minimum..Maximum, so
             ' stored values must fit each control's range. The same applies to the box writes
             ' below.
-            mxx(i).Value = mic(i).x
-            myy(i).Value = mic(i).y
+            mxx(i).Value = mic(i).x / unidad_de_medida
+            myy(i).Value = mic(i).y / unidad_de_medida
         Next
         cajafrecuencia.Value = sebastian("frecuencia", texto)
 
@@ -314,8 +314,8 @@ Partial Public Class obvobex
             ganancia(i).Value = line_array.speaker(i).gain
             delay(i).Value = line_array.speaker(i).delay
         Next
-        xsuperior.Value = line_array.ubicacion.X
-        ysuperior.Value = line_array.ubicacion.Y
+        xsuperior.Value = line_array.ubicacion.X / unidad_de_medida
+        ysuperior.Value = line_array.ubicacion.Y / unidad_de_medida
         numerodeclusters.Value = line_array.numero_de_speakers
         rotaciontotal.Value = line_array.rotacion
         gain_master.Value = line_array.speaker(1).gain_master
@@ -324,8 +324,8 @@ Partial Public Class obvobex
         For i = 1 To numeromaximodesubbajos
             Dim esta As Boolean
             esta = subbajo(i).estado
-            coordenadax_bajos(i).Value = subbajo(i).imagen.ubicacion.X
-            coordenaday_bajos(i).Value = subbajo(i).imagen.ubicacion.Y
+            coordenadax_bajos(i).Value = subbajo(i).imagen.ubicacion.X / unidad_de_medida
+            coordenaday_bajos(i).Value = subbajo(i).imagen.ubicacion.Y / unidad_de_medida
             If subbajo(i).mute = 0 Then mutes_bajos(i).Image = bodega.muteon.Image
             If subbajo(i).polaridad = PI Then fases_bajos(i).Image = bodega.faseinv.Image
             gains_bajos(i).Value = subbajo(i).gain

@@ -387,8 +387,8 @@ Partial Public Class obvobex
     Private Sub zoomin_aereo()
         'coloca los valores actuales de las cajas de texto
 
-        Dim midecimalc As Double = Val(Me.xinmediato.Text)
-        Dim midecimalf As Double = Val(Me.yinmediato.Text)
+        Dim midecimalc As Double = Val(Me.x3d.Text)
+        Dim midecimalf As Double = Val(Me.z3d.Text)
 
         Dim centrox1 As Double
         Dim centrox2 As Double
@@ -402,9 +402,9 @@ Partial Public Class obvobex
         End If
 
         ancho_aereo = ancho_aereo - 5
-        ' The height is 30 / factor, which is always 0.6 of the width, so the view keeps a 5:3
-        ' shape. Example: width 45 gives a factor of 1.111 and a height of 27.
-        factorzoom_aereo = 50 / ancho_aereo
+        ' The 300-pixel view shows 30 units at factor 1, so the factor is 30 / width and the
+        ' height equals the width. Example: width 25 gives a factor of 1.2 and a height of 25.
+        factorzoom_aereo = 30 / ancho_aereo
         alto_aereo = 30 / factorzoom_aereo
 
         centrox1 = midecimalc - (ancho_aereo / 2)
@@ -589,7 +589,7 @@ Partial Public Class obvobex
         End If
 
         ancho_aereo = ancho_aereo + 5
-        factorzoom_aereo = 50 / ancho_aereo
+        factorzoom_aereo = 30 / ancho_aereo
         alto_aereo = 30 / factorzoom_aereo
 
         centrox1 = midecimalc - (ancho_aereo / 2)

@@ -91,11 +91,11 @@ Partial Public Class obvobex
             ' even if no button matched.
             If sender.Equals(micro(cont)) Then
                 mic(cont).estado = True
-                ' Both coordinates are read from the same text field, scaled into plan units. The
-                ' fixed offsets are added after scaling, so they do not change with the unit. Val
-                ' returns 0 for text that does not start with a number.
+                ' The memory point is scaled into plan units. The fixed offsets are added after
+                ' scaling, so they do not change with the unit. Val returns 0 for text that does
+                ' not start with a number.
                 mic(cont).x = Val(xmemoria.Text) * unidad_de_medida + 0.7399999999999984
-                mic(cont).y = Val(xmemoria.Text) * unidad_de_medida - 1.5999999999999996
+                mic(cont).y = Val(ymemoria.Text) * unidad_de_medida - 1.5999999999999996
                 check_mic(cont).Checked = True
                 mic(cont).actualizarp()
                 controles_deshabilitados = True
@@ -289,9 +289,9 @@ Partial Public Class obvobex
         For i = 1 To numero_maximo_de_superficies
             If borrando = True And indicador_borrar = 3 And boton_izquierdo_apretado = False Then
                 If i = indicedmenor Then
-                    lapiz_superficies.Color = Color.Red
+                    pluma.Color = Color.Red
                 Else
-                    lapiz_superficies.Color = color_dibujos
+                    pluma.Color = colorSuperficies
                 End If
             End If
             If piso(i).estado = True Then
@@ -331,7 +331,7 @@ Partial Public Class obvobex
                 y2L = absisa(yahora)
                 campo.DrawLine(pluma, x1L, y1L, x2L, y2L)
             End If
-            Return campo
         End If
+        Return campo
     End Function
 End Class

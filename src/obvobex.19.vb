@@ -301,10 +301,6 @@ Partial Public Class obvobex
 
         factorzoom_db = rango_dinamico_db / 193
 
-        If factorzoom_db < 1 Then
-            factorzoom = 1
-        End If
-
         nivel_db_abajo = nivel_ahora_db - rango_dinamico_db / 2
         If nivel_db_abajo < 0 Then nivel_db_abajo = 0
 
@@ -487,15 +483,15 @@ Partial Public Class obvobex
             My.Computer.FileSystem.DeleteFile("C:/Zalvaria_audio/settings3")
         End If
 
-        If My.Computer.FileSystem.DirectoryExists("c:/Zalvaria_audio") = False Then
-            My.Computer.FileSystem.CreateDirectory("c:/Zalvaria_audio")
+        If My.Computer.FileSystem.DirectoryExists("C:/Zalvaria_audio") = False Then
+            My.Computer.FileSystem.CreateDirectory("C:/Zalvaria_audio")
         End If
 
         Dim file As System.IO.FileStream
-        file = System.IO.File.Create("c:\Zalvaria_audio/settings3")
+        file = System.IO.File.Create("C:\Zalvaria_audio/settings3")
         file.Close()
 
-        Dim vamos_a_escribir_settings As New StreamWriter("c:/Zalvaria_audio/settings3")
+        Dim vamos_a_escribir_settings As New StreamWriter("C:/Zalvaria_audio/settings3")
         ' Writes entries as key, value, ':' with no separator, for example
         ' "idiomaingles:unidad_de_medida1:". Values must not contain ':'. CStr follows the current
         ' culture, which can write a comma decimal; sebastian turns that back into a point.
@@ -508,7 +504,7 @@ Partial Public Class obvobex
     Public Sub revision_de_settings()
 
         ' With no folder or file, the current language and unit are kept.
-        If My.Computer.FileSystem.DirectoryExists("C:\Zalvaria_audio") = False Then
+        If My.Computer.FileSystem.DirectoryExists("C:/Zalvaria_audio") = False Then
             Exit Sub
         End If
 
@@ -564,6 +560,7 @@ Partial Public Class obvobex
         OpenFileDialog2.FileName = ""
 
         OpenFileDialog2.ShowDialog()
+        controles_deshabilitados = False
 
     End Sub
 

@@ -241,23 +241,6 @@ Partial Public Class obvobex
     Public cajaxx(10) As NumericUpDown
     Public cajayy(10) As NumericUpDown
 
-    Public altavozarray1 As New altavozarray
-    Public altavozarray2 As New altavozarray
-    Public altavozarray3 As New altavozarray
-    Public altavozarray4 As New altavozarray
-    Public altavozarray5 As New altavozarray
-    Public altavozarray6 As New altavozarray
-    Public altavozarray7 As New altavozarray
-    Public altavozarray8 As New altavozarray
-    Public altavozarray9 As New altavozarray
-    Public altavozarray10 As New altavozarray
-    Public altavozarray11 As New altavozarray
-    Public altavozarray12 As New altavozarray
-    Public altavozarray13 As New altavozarray
-    Public altavozarray14 As New altavozarray
-    Public altavozarray15 As New altavozarray
-    Public altavozarray16 As New altavozarray
-
     Public arrayelipsis As New arreglo
 
     Public subbajo1 As New subbajo

@@ -109,12 +109,9 @@ Partial Public Class obvobex
     Private Sub cajadelosx_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cajax9_bajos.ValueChanged, cajax10_bajos.ValueChanged, cajax1_bajos.ValueChanged, cajax2_bajos.ValueChanged, cajax3_bajos.ValueChanged, cajax4_bajos.ValueChanged, cajax5_bajos.ValueChanged, cajax6_bajos.ValueChanged, cajax8_bajos.ValueChanged, cajax7_bajos.ValueChanged, cajax15_bajos.ValueChanged, cajax16_bajos.ValueChanged, cajax11_bajos.ValueChanged, cajax12_bajos.ValueChanged, cajax14_bajos.ValueChanged, cajax13_bajos.ValueChanged
         If controles_deshabilitados Then Exit Sub
         For i = 1 To numeromaximodesubbajos
-            ' The box value is compared unscaled with subbajo(i).x but stored scaled by
-            ' unidad_de_medida. actualizarp then runs for every subwoofer, not only the one
-            ' edited.
-            If subbajo(i).x <> Convert.ToDouble(coordenadax_bajos(i).Value) Then
-                subbajo(i).imagen.ubicacion.X = Convert.ToSingle(coordenadax_bajos(i).Value) * unidad_de_medida
-            End If
+            ' The box value is stored scaled by unidad_de_medida. actualizarp then runs for every
+            ' subwoofer, not only the one edited.
+            subbajo(i).imagen.ubicacion.X = Convert.ToSingle(coordenadax_bajos(i).Value) * unidad_de_medida
             subbajo(i).actualizarp()
         Next
         variacion_respuesta_frecuencia()
@@ -122,9 +119,7 @@ Partial Public Class obvobex
     Private Sub cajadelosy_valuechanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cajay9_bajos.ValueChanged, cajay10_bajos.ValueChanged, cajay1_bajos.ValueChanged, cajay2_bajos.ValueChanged, cajay3_bajos.ValueChanged, cajay4_bajos.ValueChanged, cajay5_bajos.ValueChanged, cajay6_bajos.ValueChanged, cajay8_bajos.ValueChanged, cajay7_bajos.ValueChanged, cajay15_bajos.ValueChanged, cajay16_bajos.ValueChanged, cajay11_bajos.ValueChanged, cajay12_bajos.ValueChanged, cajay14_bajos.ValueChanged, cajay13_bajos.ValueChanged
         If controles_deshabilitados Then Exit Sub
         For i = 1 To numeromaximodesubbajos
-            If subbajo(i).y <> Convert.ToDouble(coordenaday_bajos(i).Value) Then
-                subbajo(i).imagen.ubicacion.Y = Convert.ToSingle(coordenaday_bajos(i).Value) * unidad_de_medida
-            End If
+            subbajo(i).imagen.ubicacion.Y = Convert.ToSingle(coordenaday_bajos(i).Value) * unidad_de_medida
             subbajo(i).actualizarp()
         Next
         variacion_respuesta_frecuencia()

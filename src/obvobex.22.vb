@@ -542,7 +542,7 @@ Partial Public Class obvobex
             ComboSubPropio.Visible = True
         ElseIf modelito = "Zalvaria LA-Twin" Then
             asigna_array(la_twin)
-        ElseIf modelito = "Zalvaria EVO-212a" Or modelito = "ST-212A" Then
+        ElseIf modelito = "Zalvaria EVO-212a" Or modelito = "Zalvaria ST-212A" Then
             asigna_array(evo212)
         ElseIf modelito = "Zalvaria LA-205 + MB-118" Then
             asigna_array(la205)
@@ -552,6 +552,8 @@ Partial Public Class obvobex
 
         ElseIf modelito = "Zalvaria ST-112" Or modelito = "Zalvaria ST-112A" Then
             asigna_array(st112)
+        ElseIf modelito = "Zalvaria LA-115P" Then
+            asigna_array(la115p)
         End If
         modelo_de_line_array = modelito
         ' Suppresses change handlers while the model and sub combo are set from code.

@@ -191,6 +191,9 @@ Partial Public Class obvobex
 
         'altura al mouse
 
+        ' The view is fitted to the array unless the redraw comes from the wheel or a drag on
+        ' PictureBox8, which have just set it.
+        If Not mouse_instalacion Then
         vision.alto = line_array.ubicacion.Y - line_array.speaker(line_array.numero_de_speakers).imagen.ubicacion.Y + 0.5 + 1.5
 
 
@@ -209,6 +212,7 @@ Partial Public Class obvobex
         ' Zoom is how much narrower the view is than the initial width; halving ancho doubles
         ' factorzoom.
         vision.factorzoom = vision.ancho_inicial / vision.ancho
+        End If
 
 
         If line_array.estado Then
@@ -394,6 +398,7 @@ Partial Public Class obvobex
     Private Sub cambio_de_unidad_de_medida(ByVal sistema As String)
         ' Stops the ValueChanged handlers from reacting while controls are rewritten below.
         controles_deshabilitados = True
+        Dim unidad_anterior As Single = unidad_de_medida
 
         If (sistema = "imperial") Then
             imperial = True
@@ -427,8 +432,8 @@ Partial Public Class obvobex
         controles_deshabilitados = False
         actualizarcoordenadas_array()
 
-        xmemoria.Text = Val(xmemoria.Text) / unidad_de_medida
-        ymemoria.Text = Val(ymemoria.Text) / unidad_de_medida
+        xmemoria.Text = Val(xmemoria.Text) * unidad_anterior / unidad_de_medida
+        ymemoria.Text = Val(ymemoria.Text) * unidad_anterior / unidad_de_medida
 
         xinmediato.Text = ""
         yinmediato.Text = ""
@@ -457,7 +462,7 @@ Partial Public Class obvobex
         If controles_deshabilitados Then Exit Sub
 
         ' Exact, case-sensitive text match; any other model hides ComboBox18.
-        If modelo_inicial.Text = "Zalvaria LA-205" Then
+        If modelo_inicial.Text = "Zalvaria LA-205 + MB-118" Then
             ComboBox18.Visible = True
         Else
             ComboBox18.Visible = False

@@ -185,9 +185,9 @@ Partial Public Class obvobex
         frecuenciastrio(24) = frecuencia_maxima_s / asdd ^ 12
 
 
-        ' When the band text is exactly "Banda Ancha", a fixed frequency list replaces the
-        ' sixth-octave series. The same index range is still used.
-        If anchobanda.Text = "Banda Ancha" Then
+        ' For the wide band, a fixed frequency list replaces the sixth-octave series. The same
+        ' index range is still used.
+        If anchobanda.Text = "Banda Ancha/Wideband" Then
 
             frecuenciastrio(0) = (40)
             frecuenciastrio(1) = (80)
@@ -766,7 +766,6 @@ Partial Public Class obvobex
                     ' Reset the phasor sums, so that each band frequency starts from zero.
                     best = 0
                     haat = 0
-                    cabezota = False
 
                 Next i
                 'RELLENO

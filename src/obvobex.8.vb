@@ -77,9 +77,8 @@ Partial Public Class obvobex
             contradordenivelacion(I) = 1
         Next
 
-        ' The map is painted straight into the PictureBox's current image, which must already
-        ' be a Bitmap.
-        datox = vista_aerea.Image
+        ' The map is painted into a copy of the PictureBox's current image, which is then shown.
+        datox = New Bitmap(vista_aerea.Image)
         graphicsobject = Graphics.FromImage(datox)
         colordelinea = Color.White
         Dim lapizcito As New Pen(colordelinea, 1)
@@ -106,17 +105,17 @@ Partial Public Class obvobex
         ' ancho_de_banda_n counts twelfth-octave steps on each side of the centre. For
         ' example, 1/3 octave gives 2 steps each way, 4/12 in all. Any other text gives 0, and
         ' then only the centre frequency is computed.
-        If anchobanda.Text = "1/6 Octava" Then
+        If anchobanda.Text = "1/6 Oct." Then
             ancho_de_banda_n = 1
-        ElseIf anchobanda.Text = "1/3 Octava" Then
+        ElseIf anchobanda.Text = "1/3 Oct." Then
             ancho_de_banda_n = 2
-        ElseIf anchobanda.Text = "1/2 Octava" Then
+        ElseIf anchobanda.Text = "1/2 Oct." Then
             ancho_de_banda_n = 3
-        ElseIf anchobanda.Text = "1 Octava" Then
+        ElseIf anchobanda.Text = "1 Oct." Then
             ancho_de_banda_n = 6
-        ElseIf anchobanda.Text = "2 Octavas" Then
+        ElseIf anchobanda.Text = "2 Oct." Then
             ancho_de_banda_n = 12
-        ElseIf anchobanda.Text = "Banda Ancha" Then
+        ElseIf anchobanda.Text = "Banda Ancha/Wideband" Then
             ancho_de_banda_n = 12
         Else
             ancho_de_banda_n = 0
@@ -158,7 +157,7 @@ Partial Public Class obvobex
         frecuencias(23) = CSng(frec * relacion_frec ^ 12)
         frecuencias(24) = CSng(frec / relacion_frec ^ 12)
 
-        If anchobanda.Text = "1/6 Octava" Then
+        If anchobanda.Text = "Banda Ancha/Wideband" Then
             frecuencias(0) = 40.0!
             frecuencias(1) = 80.0!
             frecuencias(2) = 100.0!
@@ -344,7 +343,7 @@ Partial Public Class obvobex
                         If speaker(z).estado = True Then
                             ' Distance in three dimensions, with the source's own z taken as
                             ' 0.
-                            speaker(z).distancia = Math.Sqrt((speaker(z).pr.x - p3d.x) ^ 2 + (speaker(z).pr.y - p3d.y) ^ 2 + (p3d.z) ^ 2)
+                            speaker(z).distancia = Math.Sqrt((speaker(z).imagen.p(0).X - p3d.x) ^ 2 + (speaker(z).imagen.p(0).Y - p3d.y) ^ 2 + (p3d.z) ^ 2)
                             ' Points closer than 0.5 to an enabled source are later painted
                             ' black to mark it.
                             If speaker(z).distancia < 0.5 Then
@@ -354,7 +353,7 @@ Partial Public Class obvobex
                     Next
                     For z = 1 To numeromaximodesubbajos
                         If subbajo(z).estado = True Then
-                            subbajo(z).distancia = Math.Sqrt((subbajo(z).pr.x - p3d.x) ^ 2 + (subbajo(z).pr.y - p3d.y) ^ 2 + (p3d.z) ^ 2)
+                            subbajo(z).distancia = Math.Sqrt((subbajo(z).imagen.ubicacion.X - p3d.x) ^ 2 + (subbajo(z).imagen.ubicacion.Y - p3d.y) ^ 2 + (p3d.z) ^ 2)
                             If subbajo(z).distancia < 0.5 Then
                                 seenciende = True
                             End If
@@ -363,8 +362,8 @@ Partial Public Class obvobex
 
                     For z = 1 To arrayelipsis.numeromaximodealtavoces
                         If speaker(z).estado = True Then
-                            finalx = (p3d.x - speaker(z).pr.x)
-                            finalz = (p3d.y - speaker(z).pr.y)
+                            finalx = (p3d.x - speaker(z).imagen.p(0).X)
+                            finalz = (p3d.y - speaker(z).imagen.p(0).Y)
 
                             ' Quadrant-by-quadrant arctangent giving the direction in 0 to 2π.
                             ' Every case with finalx = 0 is handled separately, so the
@@ -535,9 +534,6 @@ Partial Public Class obvobex
                     nivel_pixel_aproximado = nivel_pixel_aproximado + nivel_pixel
                     Sumatoriay = 0
                     Sumatoriax = 0
-                    ' Distances do not depend on frequency, so clearing the flag on each pass
-                    ' still leaves the last pass's result for the colour choice.
-                    seenciende = False
 
                 Next
 

@@ -194,24 +194,24 @@ Partial Public Class obvobex
         ' The view is fitted to the array unless the redraw comes from the wheel or a drag on
         ' PictureBox8, which have just set it.
         If Not mouse_instalacion Then
-        vision.alto = line_array.ubicacion.Y - line_array.speaker(line_array.numero_de_speakers).imagen.ubicacion.Y + 0.5 + 1.5
+            vision.alto = line_array.ubicacion.Y - line_array.speaker(line_array.numero_de_speakers).imagen.ubicacion.Y + 0.5 + 1.5
 
 
-        vision.yabajo = line_array.speaker(line_array.numero_de_speakers).imagen.ubicacion.Y - 0.5 - 1.5
+            vision.yabajo = line_array.speaker(line_array.numero_de_speakers).imagen.ubicacion.Y - 0.5 - 1.5
 
-        vision.yarriba = vision.yabajo + vision.alto
+            vision.yarriba = vision.yabajo + vision.alto
 
-        ' Width is 0.6 of the height and centred on the array: alto 8 gives ancho 4.8 and
-        ' xizquierdo at X minus 2.4.
-        vision.ancho = vision.alto / 1.6666666666666667
+            ' Width is 0.6 of the height and centred on the array: alto 8 gives ancho 4.8 and
+            ' xizquierdo at X minus 2.4.
+            vision.ancho = vision.alto / 1.6666666666666667
 
-        vision.xizquierdo = line_array.ubicacion.X - vision.ancho / 2
+            vision.xizquierdo = line_array.ubicacion.X - vision.ancho / 2
 
-        vision.xderecho = vision.xizquierdo + vision.ancho
+            vision.xderecho = vision.xizquierdo + vision.ancho
 
-        ' Zoom is how much narrower the view is than the initial width; halving ancho doubles
-        ' factorzoom.
-        vision.factorzoom = vision.ancho_inicial / vision.ancho
+            ' Zoom is how much narrower the view is than the initial width; halving ancho doubles
+            ' factorzoom.
+            vision.factorzoom = vision.ancho_inicial / vision.ancho
         End If
 
 

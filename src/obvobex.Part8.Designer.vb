@@ -1001,9 +1001,9 @@ Partial Class obvobex
         Me.Label82.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label82.Location = New System.Drawing.Point(12, 15)
         Me.Label82.Name = "Label82"
-        Me.Label82.Size = New System.Drawing.Size(206, 22)
+        Me.Label82.Size = New System.Drawing.Size(83, 22)
         Me.Label82.TabIndex = 0
-        Me.Label82.Text = "Proyecto G.P.A. Elipsis"
+        Me.Label82.Text = "Proyecto"
         '
         'Panel10
         '

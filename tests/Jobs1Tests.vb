@@ -1,19 +1,7 @@
-Imports System.Reflection
-
 Public Class Jobs1Tests
-
-    ' Raises a control's own event (OnMouseMove, OnPreviewKeyDown, OnClick...) as the user's
-    ' mouse or keyboard would.
-    Private Shared Sub Dispara(c As Control, metodo As String, e As EventArgs)
-        GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     Private Shared Sub Apunta(f As obvobex, x As Double, y As Double)
         Dispara(f.PictureBox1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, f.ordenada(x), f.absisa(y), 0))
-    End Sub
-
-    Private Shared Sub Tecla(f As obvobex, k As Keys)
-        Dispara(f.PictureBox1, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(k))
     End Sub
 
     ' Height of the pixel's colour on the legend: larger is louder, -1 is a colour the legend lacks.
@@ -109,7 +97,7 @@ Public Class Jobs1Tests
             f.rotaciontotal.Value = 5
             f.ComboBox8.Text = "7"
             Apunta(f, 20, 8)
-            Tecla(f, Keys.A)
+            Tecla(f.PictureBox1, Keys.A)
             Assert.Equal(f.la108a.name, f.line_array.speaker(8).name)
             Assert.Equal(20D, f.xsuperior.Value)
             Assert.Equal(8D, f.ysuperior.Value)
@@ -171,7 +159,7 @@ Public Class Jobs1Tests
         Try
             f.mx1.Value = 12 : f.my1.Value = 2 : f.check_mic1.Checked = True
             Apunta(f, 10, 1)
-            Tecla(f, Keys.D1)
+            Tecla(f.PictureBox1, Keys.D1)
             Dim antes = Huella(f.respfrecuencia.Image)
             Dim c = f.Controls.Find(control, True).Single
             If TypeOf c Is NumericUpDown Then
@@ -256,7 +244,7 @@ Public Class Jobs1Tests
             Dispara(f.PictureBox1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, f.ordenada(20), f.absisa(1), 0))
             f.set1.PerformClick()
             Apunta(f, 30, 2)
-            Tecla(f, Keys.D2)
+            Tecla(f.PictureBox1, Keys.D2)
             Assert.Equal(20D, f.cajax1_bajos.Value)
             Assert.Equal(30D, f.cajax2_bajos.Value)
             Assert.True(HayTrazo(f, 20, 1))

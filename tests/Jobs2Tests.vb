@@ -10,11 +10,7 @@ Public Class Jobs2Tests
     Private Shared Sub Raton(c As Control, evento As String, Optional x As Integer = 0, Optional y As Integer = 0, Optional delta As Integer = 0)
         Dim e As EventArgs = EventArgs.Empty
         If evento <> "MouseEnter" And evento <> "MouseLeave" And evento.StartsWith("Mouse") Then e = New MouseEventArgs(MouseButtons.Left, 1, x, y, delta)
-        GetType(Control).GetMethod("On" & evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
-
-    Private Shared Sub Tecla(c As Control, k As Keys)
-        GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New PreviewKeyDownEventArgs(k)})
+        Dispara(c, "On" & evento, e)
     End Sub
 
     ' Holds or releases the left button, as Control.MouseButtons reports it.

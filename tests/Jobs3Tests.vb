@@ -12,10 +12,6 @@ Public Class Jobs3Tests
         GetType(FileDialog).GetMethod("OnFileOk", Oculto).Invoke(d, {New CancelEventArgs()})
     End Sub
 
-    Private Shared Sub Lanzar(c As Control, evento As String, e As EventArgs)
-        c.GetType().GetMethod(evento, Oculto).Invoke(c, {e})
-    End Sub
-
     Private Shared Function Raton(x As Integer, y As Integer) As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.None, 1, x, y, 0)
     End Function
@@ -79,7 +75,7 @@ Public Class Jobs3Tests
             f.x1.Value = 1 : f.y1.Value = 2 : f.x2.Value = 30 : f.y2.Value = 3 : f.ingresalinea.PerformClick()
             f.x1_superficie.Value = 10 : f.x2_superficie.Value = 40 : f.y2_superficie.Value = 5 : f.Button3.PerformClick()
             f.dibujahumano.PerformClick()
-            Lanzar(f.PictureBox1, "OnMouseMove", Raton(200, 300)) : Lanzar(f.PictureBox1, "OnMouseUp", Raton(200, 300))
+            Dispara(f.PictureBox1, "OnMouseMove", Raton(200, 300)) : Dispara(f.PictureBox1, "OnMouseUp", Raton(200, 300))
             humanox = f.humano(1).x
             f.cajafrecuencia.Value = 250 : f.anchobanda.Text = "1/3 Oct." : f.blocdenotas.Text = "Sala: norte"
             f.Button6.PerformClick()
@@ -162,7 +158,7 @@ Public Class Jobs3Tests
         Try
             f.botonopciones.PerformClick()
             Dim leyenda = CType(f.colores.Image, Bitmap).GetPixel(20, 330)
-            Lanzar(f.colores, "OnClick", EventArgs.Empty)
+            Dispara(f.colores, "OnClick", EventArgs.Empty)
             Assert.True(f.colores_cambiados)
             Assert.NotEqual(leyenda, CType(f.colores.Image, Bitmap).GetPixel(20, 330))
 
@@ -177,7 +173,7 @@ Public Class Jobs3Tests
             f.inviertecolores.Checked = True
             Assert.Equal(Color.Black.ToArgb(), CType(f.PictureBox1.Image, Bitmap).GetPixel(3, 3).ToArgb())
 
-            f.presicionvelocidad.Value = 4 : Lanzar(f.presicionvelocidad, "OnScroll", EventArgs.Empty)
+            f.presicionvelocidad.Value = 4 : Dispara(f.presicionvelocidad, "OnScroll", EventArgs.Empty)
             Assert.Equal(4, f.vel)
             f.check_automaticamente.Checked = False
             Assert.True(f.actualiza_resp_frecuencia.Visible)
@@ -198,7 +194,7 @@ Public Class Jobs3Tests
         Try
             f.botonopciones.PerformClick()
             f.xsuperior.Value = 3
-            Lanzar(f.PictureBox1, "OnMouseMove", Raton(200, 300)) : Lanzar(f.PictureBox1, "OnMouseClick", Raton(200, 300))
+            Dispara(f.PictureBox1, "OnMouseMove", Raton(200, 300)) : Dispara(f.PictureBox1, "OnMouseClick", Raton(200, 300))
             Dim memoria = f.xmemoria.Text
             Dim regla = Pintados(f.barrax.Image, Color.White)
             f.CheckBox19.Checked = True
@@ -251,7 +247,7 @@ Public Class Jobs3Tests
             Assert.True(MyProject.Forms.creditos.Visible)
             f.cajafrecuencia.Value = 250
             Dim texto As String = Nothing
-            ConDialogos(Sub() Lanzar(f.Label25, "OnClick", EventArgs.Empty), Sub(d) texto = Mensaje(d))
+            ConDialogos(Sub() Dispara(f.Label25, "OnClick", EventArgs.Empty), Sub(d) texto = Mensaje(d))
             Assert.Equal("Longitud de onda para 250 Hz: 1.376 m.  Periodo: 4 ms.", texto)
         Finally
             MyProject.Forms.creditos = Nothing

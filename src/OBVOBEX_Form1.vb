@@ -176,8 +176,8 @@ Partial Public Class obvobex
         If e.KeyValue > 111 And e.KeyValue < 122 Then
             ' Double to String follows the current culture and may give a comma; a dot is written
             ' so Val, which only reads a dot, can parse it back.
-            xmemoria.Text = Replace(xahora, ",", ".")
-            ymemoria.Text = Replace(yahora, ",", ".")
+            xmemoria.Text = Replace(xahora / unidad_de_medida, ",", ".")
+            ymemoria.Text = Replace(yahora / unidad_de_medida, ",", ".")
         End If
 
         Select Case e.KeyValue

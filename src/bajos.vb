@@ -13,10 +13,17 @@ Public Class bajos
 
     ''' <summary>
     ''' Turns on subwoofer n at (x, y), given in the unit shown to the user, and writes the place
-    ''' into its boxes. An n outside 1 to numeromaximodesubbajos changes nothing.
+    ''' into its boxes. An n outside 1 to numeromaximodesubbajos, or a place outside the range of
+    ''' its boxes, changes nothing.
     ''' </summary>
     Public Sub nuevosubbajo(ByVal n As Integer, ByVal x As Double, ByVal y As Double)
         If n < 1 Or n > obvobex.numeromaximodesubbajos Then Exit Sub
+        With obvobex.coordenadax_bajos(n)
+            If x < .Minimum Or x > .Maximum Then Exit Sub
+        End With
+        With obvobex.coordenaday_bajos(n)
+            If y < .Minimum Or y > .Maximum Then Exit Sub
+        End With
         obvobex.subbajo(n).estado = True
         obvobex.subbajo(n).imagen.ubicacion.X = x * obvobex.unidad_de_medida
         obvobex.subbajo(n).imagen.ubicacion.Y = y * obvobex.unidad_de_medida

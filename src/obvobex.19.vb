@@ -140,6 +140,7 @@ Partial Public Class obvobex
 #Region "diferentes clases de click"
 
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles acercade.Click
+        creditos.Label1.Text = version
         creditos.Visible = True
 
     End Sub

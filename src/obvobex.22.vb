@@ -559,7 +559,7 @@ Partial Public Class obvobex
         ' Suppresses change handlers while the model and sub combo are set from code.
         controles_deshabilitados = True
         elije_modelo_de_array.Text = modelito
-        ComboSubPropio.SelectedIndex = ComboBox18.SelectedIndex
+        ComboSubPropio.SelectedIndex = line_array.numero_de_subbajos
         controles_deshabilitados = False
         ' Box positions are rebuilt before the array is marked active and before its coordinates
         ' are read back below.

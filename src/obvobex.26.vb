@@ -68,6 +68,7 @@ Partial Public Class obvobex
 
         ' The text is stored from the combo even when no branch above matched.
         modelo_de_line_array = elije_modelo_de_array.Text
+        actualizarcoordenadas_array()
         variacion_respuesta_frecuencia()
 
     End Sub

@@ -454,6 +454,7 @@ Partial Public Class obvobex
         Dim d As Integer = ComboSubPropio.SelectedIndex
         line_array.numero_de_subbajos = d
         line_array.actualizar_puntos()
+        actualizarcoordenadas_array()
         variacion_respuesta_frecuencia()
     End Sub
 

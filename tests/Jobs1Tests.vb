@@ -92,7 +92,9 @@ Public Class Jobs1Tests
         Dim f = Programa.Abrir()
         Try
             f.elije_modelo_de_array.Text = "Zalvaria LA-108a + SB-118"
+            Assert.Equal(f.line_array.speaker(6).imagen.ubicacion.Y, Val(f.coordenaday(6).Text), 1)
             f.ComboSubPropio.SelectedIndex = 2
+            Assert.Equal(f.line_array.speaker(6).imagen.ubicacion.Y, Val(f.coordenaday(6).Text), 1)
             f.numerodeclusters.Value = 8
             f.rotaciontotal.Value = 5
             f.ComboBox8.Text = "7"
@@ -121,12 +123,16 @@ Public Class Jobs1Tests
             ' As after opening a project that has no array: "Array" then shows the create panel.
             f.line_array.estado = False
             f.setarray.PerformClick()
+            f.modelo_inicial.Text = "Zalvaria LA-205 + MB-118"
+            f.ComboBox18.SelectedIndex = 1
             f.modelo_inicial.Text = modelo
             Assert.Equal(nombre = "LA-205", f.ComboBox18.Visible)
             f.numerodeclusters_creararray.Value = 5
             f.aceptar_creararray.PerformClick()
             Assert.Equal(nombre, f.line_array.speaker(1).name)
             Assert.Equal(5, f.line_array.numero_de_speakers)
+            Assert.Equal(If(nombre = "LA-205", 1, 0), f.line_array.numero_de_subbajos)
+            Assert.Equal(f.line_array.numero_de_subbajos, f.ComboSubPropio.SelectedIndex)
         Finally
             Programa.Cerrar(f)
         End Try
@@ -257,6 +263,9 @@ Public Class Jobs1Tests
             Assert.True(HayTrazo(f, 30, 6))
             f.CheckBox3.Checked = False
             Assert.False(HayTrazo(f, 20, 1))
+            f.xmemoria.Text = "300"
+            f.set3.PerformClick()
+            Assert.False(f.subbajo(3).estado)
         Finally
             Programa.Cerrar(f)
         End Try

@@ -201,6 +201,9 @@ Public Class Jobs3Tests
             Assert.Equal(9.84D, f.xsuperior.Value)
             Assert.Equal(Math.Round(Val(memoria) / 0.3048, 2), Math.Round(Val(f.xmemoria.Text), 2))
             Assert.NotEqual(regla, Pintados(f.barrax.Image, Color.White))
+            Dispara(f.PictureBox1, "OnMouseMove", Raton(200, 300)) : Tecla(f.PictureBox1, Keys.F7)
+            Assert.Equal(Val(f.xinmediato.Text), Math.Round(Val(f.xmemoria.Text), 2))
+            Assert.Equal(Val(f.yinmediato.Text), Math.Round(Val(f.ymemoria.Text), 2))
             f.CheckBox19.Checked = False
             Assert.Equal(3D, f.xsuperior.Value)
             Assert.Equal(Val(memoria), Math.Round(Val(f.xmemoria.Text), 2))
@@ -245,6 +248,7 @@ Public Class Jobs3Tests
             f.Button6.PerformClick()
             f.acercade.PerformClick()
             Assert.True(MyProject.Forms.creditos.Visible)
+            Assert.Equal(f.Text, MyProject.Forms.creditos.Label1.Text)
             f.cajafrecuencia.Value = 250
             Dim texto As String = Nothing
             ConDialogos(Sub() Dispara(f.Label25, "OnClick", EventArgs.Empty), Sub(d) texto = Mensaje(d))

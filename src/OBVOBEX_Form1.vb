@@ -217,8 +217,10 @@ Partial Public Class obvobex
     ''' i comes from F1-F10 as 1..10; mic, check_mic, mxx and myy all need that index.
     ''' </summary>
     Public Sub nuevo_mic_en_p_inmediato(ByVal i As Integer)
+        ' The microphone is placed at a fixed offset from the cursor, not on it; where its boxes
+        ' can't hold that place, nothing changes.
+        If Not mic_cabe(i, xahora + 0.7399999999999984, yahora - 1.5999999999999996) Then Exit Sub
         mic(i).estado = True
-        ' The microphone is placed at a fixed offset from the cursor, not on it.
         mic(i).x = xahora + 0.7399999999999984
         mic(i).y = yahora - 1.5999999999999996
         check_mic(i).Checked = True

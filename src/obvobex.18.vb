@@ -89,18 +89,17 @@ Partial Public Class obvobex
         Do
             ' sender is compared against all ten buttons. The response below is recomputed once,
             ' even if no button matched.
-            If sender.Equals(micro(cont)) Then
+            ' The memory point is scaled into plan units. The fixed offsets are added after
+            ' scaling, so they do not change with the unit. Val returns 0 for text that does
+            ' not start with a number. Where the mic's boxes can't hold the place, nothing changes.
+            If sender.Equals(micro(cont)) AndAlso mic_cabe(cont, Val(xmemoria.Text) * unidad_de_medida + 0.7399999999999984, Val(ymemoria.Text) * unidad_de_medida - 1.5999999999999996) Then
                 mic(cont).estado = True
-                ' The memory point is scaled into plan units. The fixed offsets are added after
-                ' scaling, so they do not change with the unit. Val returns 0 for text that does
-                ' not start with a number.
                 mic(cont).x = Val(xmemoria.Text) * unidad_de_medida + 0.7399999999999984
                 mic(cont).y = Val(ymemoria.Text) * unidad_de_medida - 1.5999999999999996
                 check_mic(cont).Checked = True
                 mic(cont).actualizarp()
                 controles_deshabilitados = True
-                ' Writing Value throws if the converted value falls outside the spinner's
-                ' Minimum..Maximum. When the value changes, the ValueChanged handler runs,
+                ' When the value changes, the ValueChanged handler runs,
                 ' recomputes mic.x from the spinner and calls variacion_respuesta_frecuencia
                 ' again.
                 mxx(cont).Value = mic(cont).x / unidad_de_medida
@@ -111,6 +110,14 @@ Partial Public Class obvobex
         Loop While cont <= 10
         variacion_respuesta_frecuencia()
     End Sub
+
+    ''' <summary>
+    ''' True when (x, y), in plan units, lies within the X and Y boxes of mic i.
+    ''' </summary>
+    Private Function mic_cabe(ByVal i As Integer, ByVal x As Double, ByVal y As Double) As Boolean
+        Return x / unidad_de_medida >= mxx(i).Minimum And x / unidad_de_medida <= mxx(i).Maximum And
+            y / unidad_de_medida >= myy(i).Minimum And y / unidad_de_medida <= myy(i).Maximum
+    End Function
 
     Private Sub Button21_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles boton_microfonos.Click
         desicion_panelvisible("boton_microfonos")

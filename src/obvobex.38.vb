@@ -413,17 +413,16 @@ Partial Public Class obvobex
 
             letra_de_unidad_de_medida = letra_de_metros
         End If
+        ' The boxes' ranges cover the same stretch of the field, in metres, in either unit.
         For n As Integer = 1 To numeromaximodesubbajos
-            ' NumericUpDown throws if a converted value falls outside its Minimum and Maximum, so
-            ' those ranges must hold the values in both units.
-            coordenadax_bajos(n).Value = subbajo(n).imagen.ubicacion.X / unidad_de_medida
-            coordenaday_bajos(n).Value = subbajo(n).imagen.ubicacion.Y / unidad_de_medida
+            caja_en_unidad(coordenadax_bajos(n), -50, 150, subbajo(n).imagen.ubicacion.X)
+            caja_en_unidad(coordenaday_bajos(n), -50, 90, subbajo(n).imagen.ubicacion.Y)
         Next n
 
         ' mic, mxx and myy must have slots 1 through 10.
         For n As Integer = 1 To 10
-            mxx(n).Value = mic(n).x / unidad_de_medida
-            myy(n).Value = mic(n).y / unidad_de_medida
+            caja_en_unidad(mxx(n), -50, 150, mic(n).x)
+            caja_en_unidad(myy(n), -50, 80, mic(n).y)
         Next n
 
         xsuperior.Value = Math.Round(100 * line_array.ubicacion.X / unidad_de_medida) / 100
@@ -446,6 +445,19 @@ Partial Public Class obvobex
         End If
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Gives caja the range minimo..maximo, in metres, in the unit shown, and shows metros in it.
+    ''' The box is widened first, so that neither range clamps the value on the way and no
+    ''' ValueChanged handler moves anything.
+    ''' </summary>
+    Private Sub caja_en_unidad(ByVal caja As NumericUpDown, ByVal minimo As Double, ByVal maximo As Double, ByVal metros As Double)
+        caja.Minimum = -1000000
+        caja.Maximum = 1000000
+        caja.Value = metros / unidad_de_medida
+        caja.Minimum = minimo / unidad_de_medida
+        caja.Maximum = maximo / unidad_de_medida
     End Sub
 
     Private Sub ComboBox17_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboSubPropio.SelectedIndexChanged

@@ -94,7 +94,22 @@ Public Class Jobs2Tests
             Assert.False(f.mic(3).estado)
             Assert.False(f.check_mic3.Checked)
             Assert.Equal(0D, f.mxx(3).Value)
+
+            ' A place beyond a mic's boxes places nothing: M4 with x 300, F6 over the field panned past 150 m.
+            f.xmemoria.Text = "300"
+            f.mico4.PerformClick()
+            Assert.False(f.mic(4).estado)
+            For i = 1 To 4
+                Raton(f.PictureBox1, "MouseMove", 450, 100) : Raton(f.PictureBox1, "MouseDown", 450, 100)
+                BotonIzquierdo(True) : Raton(f.PictureBox1, "MouseMove", 50, 100) : BotonIzquierdo(False)
+            Next
+            Raton(f.PictureBox1, "MouseMove", 300, 100)
+            Tecla(f.PictureBox1, Keys.F6)
+            Assert.True(f.xahora > 150)
+            Assert.False(f.mic(6).estado)
+            Assert.Equal(0D, f.mx6.Value)
         Finally
+            BotonIzquierdo(False)
             Programa.Cerrar(f)
         End Try
     End Sub

@@ -197,14 +197,31 @@ Public Class Jobs3Tests
             Dispara(f.PictureBox1, "OnMouseMove", Raton(200, 300)) : Dispara(f.PictureBox1, "OnMouseClick", Raton(200, 300))
             Dim memoria = f.xmemoria.Text
             Dim regla = Pintados(f.barrax.Image, Color.White)
+            ' A mic and a sub at 48 m lie beyond 150 ft: the boxes' ranges follow the unit.
+            f.xmemoria.Text = "48" : f.ymemoria.Text = "5"
+            f.boton_microfonos.PerformClick() : f.mico9.PerformClick()
+            f.subs.PerformClick() : f.set4.PerformClick()
+            f.xmemoria.Text = memoria
+            f.botonopciones.PerformClick()
             f.CheckBox19.Checked = True
+            Assert.Equal(48.74, f.mic(9).x, 4)
+            Assert.Equal(159.91D, Math.Round(f.mx9.Value, 2))
+            Assert.Equal(48.0F, f.subbajo(4).imagen.ubicacion.X, 4)
+            Assert.Equal(492.13D, Math.Round(f.mx9.Maximum, 2))
+            Assert.Equal(295.28D, Math.Round(f.cajay4_bajos.Maximum, 2))
             Assert.Equal(9.84D, f.xsuperior.Value)
             Assert.Equal(Math.Round(Val(memoria) / 0.3048, 2), Math.Round(Val(f.xmemoria.Text), 2))
             Assert.NotEqual(regla, Pintados(f.barrax.Image, Color.White))
+            Dispara(f.PictureBox1, "OnMouseMove", Raton(470, 300)) : Tecla(f.PictureBox1, Keys.F9)
+            Assert.Equal(47.74, f.mic(9).x, 4)
             Dispara(f.PictureBox1, "OnMouseMove", Raton(200, 300)) : Tecla(f.PictureBox1, Keys.F7)
             Assert.Equal(Val(f.xinmediato.Text), Math.Round(Val(f.xmemoria.Text), 2))
             Assert.Equal(Val(f.yinmediato.Text), Math.Round(Val(f.ymemoria.Text), 2))
             f.CheckBox19.Checked = False
+            Assert.Equal(47.74, f.mic(9).x, 4)
+            Assert.Equal(48.0F, f.subbajo(4).imagen.ubicacion.X, 4)
+            Assert.Equal(150D, f.mx9.Maximum)
+            Assert.Equal(-50D, f.cajay4_bajos.Minimum)
             Assert.Equal(3D, f.xsuperior.Value)
             Assert.Equal(Val(memoria), Math.Round(Val(f.xmemoria.Text), 2))
             Assert.Equal(regla, Pintados(f.barrax.Image, Color.White))
@@ -232,6 +249,7 @@ Public Class Jobs3Tests
             Assert.Equal("Project", f.Button6.Text)
             Assert.True(f.CheckBox19.Checked)
             Assert.Equal(0.3048F, f.unidad_de_medida)
+            Assert.Equal(492.13D, Math.Round(f.mx1.Maximum, 2))
             f.botonopciones.PerformClick()
             f.Button24.PerformClick()
             Assert.Equal("Proyecto", f.Button6.Text)

@@ -18,12 +18,7 @@ Public Class bajos
     ''' </summary>
     Public Sub nuevosubbajo(ByVal n As Integer, ByVal x As Double, ByVal y As Double)
         If n < 1 Or n > obvobex.numeromaximodesubbajos Then Exit Sub
-        With obvobex.coordenadax_bajos(n)
-            If x < .Minimum Or x > .Maximum Then Exit Sub
-        End With
-        With obvobex.coordenaday_bajos(n)
-            If y < .Minimum Or y > .Maximum Then Exit Sub
-        End With
+        If Not obvobex.cabe(obvobex.coordenadax_bajos(n), x) Or Not obvobex.cabe(obvobex.coordenaday_bajos(n), y) Then Exit Sub
         obvobex.subbajo(n).estado = True
         obvobex.subbajo(n).imagen.ubicacion.X = x * obvobex.unidad_de_medida
         obvobex.subbajo(n).imagen.ubicacion.Y = y * obvobex.unidad_de_medida

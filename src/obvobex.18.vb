@@ -115,8 +115,14 @@ Partial Public Class obvobex
     ''' True when (x, y), in plan units, lies within the X and Y boxes of mic i.
     ''' </summary>
     Private Function mic_cabe(ByVal i As Integer, ByVal x As Double, ByVal y As Double) As Boolean
-        Return x / unidad_de_medida >= mxx(i).Minimum And x / unidad_de_medida <= mxx(i).Maximum And
-            y / unidad_de_medida >= myy(i).Minimum And y / unidad_de_medida <= myy(i).Maximum
+        Return cabe(mxx(i), x / unidad_de_medida) And cabe(myy(i), y / unidad_de_medida)
+    End Function
+
+    ''' <summary>
+    ''' True when valor lies within caja's Minimum..Maximum, so that writing it to Value can't throw.
+    ''' </summary>
+    Public Function cabe(ByVal caja As NumericUpDown, ByVal valor As Double) As Boolean
+        Return valor >= caja.Minimum And valor <= caja.Maximum
     End Function
 
     Private Sub Button21_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles boton_microfonos.Click

@@ -60,6 +60,7 @@ Partial Public Class obvobex
         imagenArreglo = PictureBox1.Image
         graf1 = Graphics.FromImage(imagenArreglo)
         graf1 = borrar_campo(graf1)
+        graf1.Dispose()
         colorweno = Color.White
         penCubreporcion = New System.Drawing.Pen(colorweno, 1)
 
@@ -192,7 +193,7 @@ Partial Public Class obvobex
         ProgressBar1.Minimum = 1
         ' One step per tested combination. With numrot 6 the loops run 21 * 6 * 216 = 27216
         ' combinations.
-        ProgressBar1.Maximum = (angtotal - cincoalvalordegrados) * numrot * 6 * 6 * 6
+        ProgressBar1.Maximum = (angtotal - cincoalvalordegrados + 1) * numrot * 6 * 6 * 6
         ProgressBar1.Value = 1
         ProgressBar1.Step = 1
 
@@ -498,6 +499,7 @@ Partial Public Class obvobex
                                             Else
                                                 ' Leaves the whole auto-adjust without applying any
                                                 ' result and with the progress bar still shown.
+                                                penCubreporcion.Dispose()
                                                 Exit Sub
 
                                             End If
@@ -802,6 +804,7 @@ Partial Public Class obvobex
 
         Next
         rotaciontotal.Value = arrayelipsis.rotaciontotal
+        penCubreporcion.Dispose()
 
 
     End Sub

@@ -649,6 +649,8 @@ Partial Public Class obvobex
         Loop Until c > 10
         g.DrawImage(img, 0, 0)
         respfrecuencia.Image = img
+        pluma.Dispose()
+        g.Dispose()
 
     End Sub
 
@@ -676,6 +678,8 @@ Partial Public Class obvobex
         End If
         g.DrawImage(img, 0, 0)
         respfrecuencia.Image = img
+        p.Dispose()
+        g.Dispose()
 
     End Sub
 

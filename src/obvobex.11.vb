@@ -601,6 +601,9 @@ Partial Public Class obvobex
 
         Next
 
+        lapiz.Dispose()
+        grafico.Dispose()
+
     End Sub
     ''' <summary>
     ''' Records where the button went down, from xahora and yahora, the cursor position already held

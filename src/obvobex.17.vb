@@ -62,6 +62,10 @@ Partial Public Class obvobex
         barray_aereo.Image = bitmap_rejilla_finaly
         dibujador_en_rejilla_x.DrawImage(bitmap_rejilla_finalx, 0, 0)
         barrax_aereo.Image = bitmap_rejilla_finalx
+        dibujador_en_rejilla_x.Dispose()
+        dibujador_en_rejilla_y.Dispose()
+        pincel_rojo.Dispose()
+        laletra.Dispose()
     End Sub
 
 
@@ -121,6 +125,10 @@ Partial Public Class obvobex
         barray.Image = bitmap_rejilla_finaly
         dibujador_en_rejilla_x.DrawImage(bitmap_rejilla_finalx, 0, 0)
         barrax.Image = bitmap_rejilla_finalx
+        dibujador_en_rejilla_x.Dispose()
+        dibujador_en_rejilla_y.Dispose()
+        pincel_rojo.Dispose()
+        laletra.Dispose()
     End Sub
 
     ''' <summary>
@@ -152,6 +160,10 @@ Partial Public Class obvobex
         Next
         dibujador_en_bitmapfinal.DrawImage(bitmapfinal, 0, 0)
         rejilla_frecuencias.Image = bitmapfinal
+        dibujador_en_bitmapfinal.Dispose()
+        dibujador_en_bitmapcorto.Dispose()
+        pincel_rojo.Dispose()
+        laletra.Dispose()
     End Sub
 
     ''' <summary>
@@ -272,7 +284,10 @@ Partial Public Class obvobex
             End If
         End If
         dibujador_en_cancha.DrawImage(cancha, 0, 0)
+        dibujador_en_cancha.Dispose()
+        Dim cancha_anterior As Image = PictureBox1.Image
         PictureBox1.Image = cancha
+        If cancha_anterior IsNot Nothing Then cancha_anterior.Dispose()
     End Sub
 
     ''' <summary>

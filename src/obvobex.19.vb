@@ -131,6 +131,7 @@ Partial Public Class obvobex
 
             End If
         Next
+        pen1.Dispose()
         dibuja.numerodelineas.Text = numerodelineas
         Return campo
 
@@ -323,7 +324,9 @@ Partial Public Class obvobex
         ' stay on the image.
         Dim imagen_db As Image = bodega.respaldo_db.Image
         Dim bmp_db As New Bitmap(imagen_db)
+        Dim imagen_anterior As Image = rejilla_db.Image
         rejilla_db.Image = bmp_db
+        If imagen_anterior IsNot Nothing AndAlso imagen_anterior IsNot imagen_db Then imagen_anterior.Dispose()
 
         Dim bmp As Bitmap
 
@@ -348,6 +351,9 @@ Partial Public Class obvobex
 
         pntGrafico.DrawImage(bmp, 0, 0)
         rejilla_db.Image = bmp
+        pntGrafico.Dispose()
+        pntNegro.Dispose()
+        impresion.Dispose()
     End Sub
 
     Private Sub rejilla_db_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles rejilla_db.MouseEnter

@@ -272,13 +272,17 @@ Partial Public Class obvobex
         ' are not drawn over.
         Dim cajita_x_zoom As Bitmap = New Bitmap(cajita_x_original) 'las hago bitmap para poder modificar la imagen
         If True Then
+            Dim anterior_x As Image = barrax_instalacion.Image
             barrax_instalacion.Image = cajita_x_zoom
+            If anterior_x IsNot Nothing AndAlso anterior_x IsNot cajita_x_original Then anterior_x.Dispose()
         End If
 
         Dim cajita_y_original As Image = instalacion.barrayrespaldo.Image 'Aqui cargo la imagen original desde la bodega 
         Dim cajita_y_zoom As Bitmap = New Bitmap(cajita_y_original) 'las hago bitmap para poder modificar la imagen
         If True Then
+            Dim anterior_y As Image = barray_instalacion.Image
             barray_instalacion.Image = cajita_y_zoom
+            If anterior_y IsNot Nothing AndAlso anterior_y IsNot cajita_y_original Then anterior_y.Dispose()
         End If
 
         Dim bx As Bitmap = barrax_instalacion.Image
@@ -323,6 +327,10 @@ Partial Public Class obvobex
         barray_instalacion.Image = by
         Bitmap_vert.DrawImage(bx, 0, 0)
         barrax_instalacion.Image = bx
+        Bitmap_hor.Dispose()
+        Bitmap_vert.Dispose()
+        momntaPS.Dispose()
+        fuente.Dispose()
     End Sub
     Private Sub dibujaaltavocetes_instalacion()
         ' Starts from a fresh copy of the background each time, so speakers from the last draw do
@@ -346,7 +354,11 @@ Partial Public Class obvobex
 
             ImageG.DrawImage(oklm, puntoaux)
         Next
+        ImageG.Dispose()
+        oklm.Dispose()
+        Dim anterior As Image = recipiente.Image
         recipiente.Image = original
+        If anterior IsNot Nothing AndAlso anterior IsNot instalacion.fondo_instalacion.Image Then anterior.Dispose()
     End Sub
     Public Sub actualizaydibuja_instalacion()
 
@@ -505,6 +517,7 @@ Partial Public Class obvobex
         If line_array.estado = True Then
         Else
         End If
+        elcolordelineray.Dispose()
         Return campo
     End Function
 
@@ -587,6 +600,8 @@ Partial Public Class obvobex
         ' The slope grows by 6 per order, so orders 1 to 4 give 6, 12, 18 or 24. It is the divisor
         ' in the cutoff formulas and has to be nonzero there.
         pendiente = 6 * ordencorte
+        fdecorterealsuperior = 2 ^ (atenuacionpuntodecorte / (pendiente)) * fdecorte
+        fdecorterealinferior = fdecorte / (2 ^ (atenuacionpuntodecorte / (pendiente)))
         variacion_respuesta_frecuencia()
     End Sub
 

@@ -320,6 +320,7 @@ Partial Public Class obvobex
         graf_borra.FillRectangle(ColorFondo_Campo_Sonoro, 0, 0, 600, 400)
 
         graf_borra.DrawImage(borra, 0, 0)
+        graf_borra.Dispose() : ColorFondo_Campo_Sonoro.Dispose()
         bodega.borra.Image = borra
 
     End Sub
@@ -504,6 +505,7 @@ Partial Public Class obvobex
         End If
 
         graf_tablanps.DrawImage(tablanps, 0, 0)
+        graf_tablanps.Dispose() : lapiz2.Dispose()
         colores.Image = tablanps
     End Sub
 

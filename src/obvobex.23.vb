@@ -39,6 +39,10 @@ Partial Public Class obvobex
                 line_array.speaker(i).imagen_instalacion.vertice(j).X = parlante.imagen_instalacion.vertice(j).X
                 line_array.speaker(i).imagen_instalacion.vertice(j).Y = parlante.imagen_instalacion.vertice(j).Y
             Next j
+            For j = 1 To parlante.imagen_instalacion.numero_de_lineas
+                line_array.speaker(i).imagen_instalacion.par_de_puntos(j).numero_1 = parlante.imagen_instalacion.par_de_puntos(j).numero_1
+                line_array.speaker(i).imagen_instalacion.par_de_puntos(j).numero_2 = parlante.imagen_instalacion.par_de_puntos(j).numero_2
+            Next
             line_array.speaker(i).imagen_instalacion.actualizar_puntos()
         Next
         For i = 1 To line_array.numero_maximo_de_speakers

@@ -535,10 +535,9 @@ Partial Public Class obvobex
         mb118.reductor.reduccion(1, 15, 0) = -25.73983
         For ie = 16 To 31
             ' Entry 15 is read on every pass but never written by the loop, so each step uses
-            ' -25.73983. For example, ie = 16 gives -25.73983 - 3 * (-3) = -16.73983, ie = 19
-            ' gives -25.73983 and ie = 31 gives -61.73983. Entries 16 to 18 therefore end up above
-            ' entry 15.
-            mb118.reductor.reduccion(1, ie, 0) = mb118.reductor.reduccion(1, 15, 0) - 3 * (ie - 19)
+            ' -25.73983. For example, ie = 16 gives -25.73983 - 3 * 1 = -28.73983 and ie = 31
+            ' gives -73.73983. Every entry from 16 on therefore falls below entry 15.
+            mb118.reductor.reduccion(1, ie, 0) = mb118.reductor.reduccion(1, 15, 0) - 3 * (ie - 15)
         Next
 
     End Sub

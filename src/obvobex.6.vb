@@ -144,9 +144,6 @@ Partial Public Class obvobex
 
 
 
-        x_cursor = Me.xahora
-        y_cursor = Me.yahora
-
         If Me.borrando = True Then
 
             ' en este caso sólo calculo la distancia del cursor con cada uno de los elementos del plano
@@ -162,6 +159,8 @@ Partial Public Class obvobex
 
             Me.xinmediato.Text = Replace(CStr(Math.Round(p.x / Me.unidad_de_medida * 100) / 100), ",", ".")
             Me.yinmediato.Text = Replace(CStr(Math.Round(p.y / Me.unidad_de_medida * 100) / 100), ",", ".")
+            x_cursor = Me.xahora
+            y_cursor = Me.yahora
 
             ' Fixed bounds: index 0 is skipped and linea must hold at least 1001 entries, whatever
             ' is in use.
@@ -221,7 +220,7 @@ Partial Public Class obvobex
 
                     ' debe reemplazar el valor y el indicador en el objeto elegido
 
-                    Me.linea(i).distancia = d2
+                    Me.piso(i).distancia = d2
 
                     If d2 < distanciamenor Then
                         distanciamenor = d2
@@ -296,11 +295,8 @@ Partial Public Class obvobex
 
     End Function
     Private Sub dibujargrilla()
-        Dim mapa1 As Bitmap
         Dim flag1 As Bitmap
         Dim i, j As Integer
-        mapa1 = New Bitmap(PictureBox1.Image)
-
         ' flag1 is the image the PictureBox already shows, so the grid is painted onto it
         ' directly. It must be at least 500 × 300 or SetPixel throws.
         flag1 = PictureBox1.Image

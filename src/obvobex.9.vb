@@ -691,6 +691,8 @@ Partial Public Class obvobex
 
 
         pntGraph.DrawImage(background, 0, 0)
+        pntGraph.Dispose()
+        mipen.Dispose()
         ' Reassigning the image lets the PictureBox show the updated bitmap.
         respfrecuencia.Image = background
 

@@ -13,13 +13,14 @@ Public Class utilitario
         num2 = NumericUpDown2.Value
         Dim point As String
         If mio.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim archivo As New StreamReader(mio.OpenFile())
-            For lines = 1 To num Step 1
-                archivo.ReadLine()
-            Next
-            For lines = 1 To num2 Step 1
-                point = point & vbCrLf & archivo.ReadLine()
-            Next
+            Using archivo As New StreamReader(mio.OpenFile())
+                For lines = 1 To num Step 1
+                    archivo.ReadLine()
+                Next
+                For lines = 1 To num2 Step 1
+                    point = point & vbCrLf & archivo.ReadLine()
+                Next
+            End Using
             TextBox1.Text = varaux & point
         End If
 

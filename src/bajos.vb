@@ -52,6 +52,7 @@ Public Class bajos
                 End With
             End If
         Next
+        pluma.Dispose()
         Return campo
     End Function
 

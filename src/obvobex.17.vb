@@ -451,7 +451,9 @@ Partial Public Class obvobex
     Public Sub borrar_instalacion()
         Dim imagen_borrar As Image = bodega.borrador_instalacion.Image
         Dim bitmap_borrado As New Bitmap(imagen_borrar)
+        Dim anterior As Image = PictureBox8.Image
         PictureBox8.Image = bitmap_borrado
+        If anterior IsNot Nothing Then anterior.Dispose()
     End Sub
 
     ''' <summary>
@@ -494,6 +496,10 @@ Partial Public Class obvobex
         dibujador_en_colores.DrawString(">118", laletrachiquita, Brushes.Black, 1, 3)
         dibujador_en_colores.DrawImage(bitmap_final_colores, 0, 0)
         colores.Image = bitmap_final_colores
+        dibujador_en_colores.Dispose()
+        pincel_rojo.Dispose()
+        laletra.Dispose()
+        laletrachiquita.Dispose()
     End Sub
 
     Private Sub Button11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles boton_instalacion.Click

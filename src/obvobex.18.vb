@@ -8,7 +8,9 @@ Partial Public Class obvobex
         ' The picture box gets a new Bitmap copy of the stored image on every call, so nothing
         ' drawn on the displayed copy reaches bodega.memoriavisual.Image.
         Dim test As New Bitmap(imagen)
+        Dim imagen_anterior As Image = PictureBox1.Image
         PictureBox1.Image = test
+        If imagen_anterior IsNot Nothing Then imagen_anterior.Dispose()
 
         ' Index 0 is never used. mic(1) through mic(10) must all exist, even those with estado
         ' False, because points are computed for all ten.
@@ -81,6 +83,8 @@ Partial Public Class obvobex
                 campo.DrawString(x, fuente, brushPintaColorTextoMics, pmic(x, 1).X + mic(x).lugarnumerox * factorzoom, pmic(x, 1).Y + mic(x).lugarnumeroy * factorzoom)
             End If
         Next
+        pluma.Dispose()
+        fuente.Dispose()
         Return campo
     End Function
 
@@ -206,6 +210,7 @@ Partial Public Class obvobex
         Else
             distancia.Visible = False
         End If
+        pluma.Dispose()
         Return campo
     End Function
 
@@ -272,6 +277,7 @@ Partial Public Class obvobex
             y2L = absisa(yahora)
             campo.DrawLine(pluma, x1L, y1L, x2L, y2L)
         End If
+        pluma.Dispose()
 
         Return campo
     End Function
@@ -291,6 +297,7 @@ Partial Public Class obvobex
         For i = 1 To 3
             campo.DrawLine(lapiz_calibrar, 0, 50 * i, PictureBox1.Width, 50 * i)
         Next i
+        lapiz_calibrar.Dispose()
         Return campo
     End Function
 
@@ -345,6 +352,7 @@ Partial Public Class obvobex
                 campo.DrawLine(pluma, x1L, y1L, x2L, y2L)
             End If
         End If
+        pluma.Dispose()
         Return campo
     End Function
 End Class

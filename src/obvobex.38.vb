@@ -251,6 +251,8 @@ Partial Public Class obvobex
         Dim n_temporal As Integer = 1
 
         g.DrawImage(bmp1, 0, 0)
+        g.Dispose()
+        bmp2.Dispose()
 
         PictureBox8.Image = bmp1
 
@@ -267,10 +269,14 @@ Partial Public Class obvobex
         img = bodega.PictureBox7.Image
         ' Copies are drawn on so the images held by bodega stay unchanged.
         bmp3 = New Bitmap(img)
+        Dim vertical_anterior As Image = Me.PictureBox7.Image
         Me.PictureBox7.Image = bmp3
+        If vertical_anterior IsNot Nothing Then vertical_anterior.Dispose()
         img2 = bodega.PictureBox6.Image
         bmp_caja = New Bitmap(img2)
+        Dim horizontal_anterior As Image = Me.PictureBox6.Image
         Me.PictureBox6.Image = bmp_caja
+        If horizontal_anterior IsNot Nothing Then horizontal_anterior.Dispose()
         Dim ar As Single
         Dim an As Single
 
@@ -300,6 +306,9 @@ Partial Public Class obvobex
         te = Math.Round(te * 100) / 100
         Me.Label43.Text = te & " " & letra_de_unidad_de_medida
         Label44.Text = line_array.numero_de_speakers
+        g2.Dispose()
+        g3.Dispose()
+        texto.Dispose()
 
 
     End Sub

@@ -808,6 +808,7 @@ Partial Public Class obvobex
                 cabezota = False
             Next h
         Next g
+        pluma.Dispose()
         ' campo is returned as passed in, with the map drawn on it.
         Return campo
     End Function

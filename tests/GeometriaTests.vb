@@ -74,25 +74,29 @@ Public Class GeometriaTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub Una_superficie_se_muestrea_cada_5_m_a_la_altura_del_publico()
+    ' Drawn either way, the samples run from the first point toward the second.
+    <Theory>
+    <InlineData(2, 0, 25, 2.3)>
+    <InlineData(25, 2.3, 2, 0)>
+    Public Sub Una_superficie_se_muestrea_cada_5_m_a_la_altura_del_publico(x1 As Double, y1 As Double, x2 As Double, y2 As Double)
         Dim f = Programa.Abrir()
         Try
             f.lineas.PerformClick()
-            f.x1_superficie.Value = 2
-            f.y1_superficie.Value = 0
-            f.x2_superficie.Value = 25
-            f.y2_superficie.Value = 2.3D
+            f.x1_superficie.Value = CDec(x1)
+            f.y1_superficie.Value = CDec(y1)
+            f.x2_superficie.Value = CDec(x2)
+            f.y2_superficie.Value = CDec(y2)
             f.Button3.PerformClick()
             Dim s = f.piso(f.numerodesuperficies)
             Assert.True(s.estado)
             Assert.Equal(4, s.numero_de_pasos)
             For i = 0 To 4
-                Assert.Equal(2 + 5 * i, s.punto(i).x, 4)
-                Assert.Equal(0.1 * 5 * i + 1.6, s.punto(i).y, 4)
+                Dim x = x1 + 5 * i * Math.Sign(x2 - x1)
+                Assert.Equal(x, s.punto(i).x, 4)
+                Assert.Equal(0.1 * (x - 2) + 1.6, s.punto(i).y, 4)
             Next
-            Assert.Equal(25, s.punto_final.x, 4)
-            Assert.Equal(3.9, s.punto_final.y, 4)
+            Assert.Equal(x2, s.punto_final.x, 4)
+            Assert.Equal(y2 + 1.6, s.punto_final.y, 4)
         Finally
             Programa.Cerrar(f)
         End Try

@@ -266,6 +266,10 @@ Public Class Jobs1Tests
             f.xmemoria.Text = "300"
             f.set3.PerformClick()
             Assert.False(f.subbajo(3).estado)
+            f.elije_modelo_sub_1.SelectedItem = f.mb118.nombre
+            For banda = 14 To 31
+                Assert.True(f.subbajo(1).reductor.reduccion(1, banda, 0) < f.subbajo(1).reductor.reduccion(1, banda - 1, 0))
+            Next
         Finally
             Programa.Cerrar(f)
         End Try
@@ -291,6 +295,7 @@ Public Class Jobs1Tests
             f.Button1.PerformClick()
             f.Button5.PerformClick()
             Dim despues = NivelAereo(f, 8, 0)
+            Assert.Equal(f.fdecorte * 2 ^ (f.atenuacionpuntodecorte / f.pendiente), f.fdecorterealsuperior, 6)
             Assert.True(antes > 0 And despues > 0)
             Assert.Equal(mas_fuerte, despues > antes)
         Finally
@@ -312,6 +317,12 @@ Public Class Jobs1Tests
             Assert.True(detras > 0)
             Assert.True(delante > detras)
             Assert.Equal(Color.Black.ToArgb, campo.GetPixel(f.ordenada(caja.X + 0.4), f.absisa(caja.Y)).ToArgb)
+            ' The legend is a gradient: no row differs from the next by more than 8 in a channel.
+            Dim ley As Bitmap = f.colores.Image
+            For fila = 1 To ley.Height - 1
+                Dim a = ley.GetPixel(ley.Width - 1, fila - 1), b = ley.GetPixel(ley.Width - 1, fila)
+                Assert.InRange(Math.Max(Math.Abs(CInt(a.R) - b.R), Math.Max(Math.Abs(CInt(a.G) - b.G), Math.Abs(CInt(a.B) - b.B))), 0, 8)
+            Next
         Finally
             Programa.Cerrar(f)
         End Try

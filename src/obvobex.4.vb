@@ -1,4 +1,0 @@
-Partial Public Class obvobex
-    Inherits System.Windows.Forms.Form
-
-End Class

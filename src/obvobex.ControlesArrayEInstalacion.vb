@@ -287,11 +287,11 @@ Partial Public Class obvobex
 
         Dim bx As Bitmap = barrax_instalacion.Image
         Dim by As Bitmap = barray_instalacion.Image
-        Dim Bitmap_vert As Graphics = Graphics.FromImage(bx) 'genera la hoja de dibujo para poder dibujar sobre la imagen
-        Dim Bitmap_hor As Graphics = Graphics.FromImage(by) 'genera la hoja de dibujo para poder dibujar sobre la imagen
+        Dim dibujador_en_regla_x As Graphics = Graphics.FromImage(bx) 'genera la hoja de dibujo para poder dibujar sobre la imagen
+        Dim dibujador_en_regla_y As Graphics = Graphics.FromImage(by) 'genera la hoja de dibujo para poder dibujar sobre la imagen
 
         Dim miColor As Color = System.Drawing.Color.Black 'la instancia que me representa el color, en este caso es negro
-        Dim momntaPS As New Pen(miColor, 0) 'esto me esta creando un objeto lapizito con color y me lo esta guardando en la variable mi pen
+        Dim lapiz_regla As New Pen(miColor, 0) 'esto me esta creando un objeto lapizito con color y me lo esta guardando en la variable mi pen
         Dim fuente As Font = New Font("arial", 11)
         Dim distancia_en_mts, n As Double
         Dim distancia_ejcx, distancia_ejcy As Integer
@@ -305,11 +305,11 @@ Partial Public Class obvobex
         n = barray_instalacion.Height / 2
         ' Assigning the Double to an Integer rounds it, to even on a .5.
         distancia_ejcy = n
-        Bitmap_hor.DrawString(CStr(distancia_en_mts) & "mts.", fuente, Brushes.Black, 0, distancia_ejcy)
+        dibujador_en_regla_y.DrawString(CStr(distancia_en_mts) & "mts.", fuente, Brushes.Black, 0, distancia_ejcy)
         ' The rules leave gaps for the label, 260 to 320 here and 130 to 220 below. These are
         ' fixed pixel spans, not taken from the control size.
-        Bitmap_hor.DrawLine(momntaPS, 20, 0, 20, 260)
-        Bitmap_hor.DrawLine(momntaPS, 20, 320, 20, 600)
+        dibujador_en_regla_y.DrawLine(lapiz_regla, 20, 0, 20, 260)
+        dibujador_en_regla_y.DrawLine(lapiz_regla, 20, 320, 20, 600)
         ' Same rounding for the other ruler. At factor 1 this gives 111.38, rounded to 111, shown
         ' as 1.11.
         distancia_en_mts = 1.2609163392 * factorzoom_instalacion / 1.132075 * 100
@@ -319,17 +319,17 @@ Partial Public Class obvobex
         ' Centres the label by taking 5 px per character off the middle. A width of 350 and the
         ' text "1.11" give 175 - 20 = 155.
         distancia_ejcx = (barrax_instalacion.Width / 2) - (5 * distanciax_string.Length)
-        Bitmap_vert.DrawString(CStr(distancia_en_mts) & "mts.", fuente, Brushes.Black, distancia_ejcx, 5)
-        Bitmap_vert.DrawLine(momntaPS, 0, 15, 130, 15)
-        Bitmap_vert.DrawLine(momntaPS, 220, 15, 400, 15)
+        dibujador_en_regla_x.DrawString(CStr(distancia_en_mts) & "mts.", fuente, Brushes.Black, distancia_ejcx, 5)
+        dibujador_en_regla_x.DrawLine(lapiz_regla, 0, 15, 130, 15)
+        dibujador_en_regla_x.DrawLine(lapiz_regla, 220, 15, 400, 15)
 
-        Bitmap_hor.DrawImage(by, 0, 0)
+        dibujador_en_regla_y.DrawImage(by, 0, 0)
         barray_instalacion.Image = by
-        Bitmap_vert.DrawImage(bx, 0, 0)
+        dibujador_en_regla_x.DrawImage(bx, 0, 0)
         barrax_instalacion.Image = bx
-        Bitmap_hor.Dispose()
-        Bitmap_vert.Dispose()
-        momntaPS.Dispose()
+        dibujador_en_regla_y.Dispose()
+        dibujador_en_regla_x.Dispose()
+        lapiz_regla.Dispose()
         fuente.Dispose()
     End Sub
     Private Sub dibujaaltavocetes_instalacion()
@@ -337,7 +337,7 @@ Partial Public Class obvobex
         ' not remain.
         Dim original As New Bitmap(instalacion.fondo_instalacion.Image)
 
-        Dim oklm As New Bitmap(instalacion.caja_bitmap_la112.Image)
+        Dim imagen_caja As New Bitmap(instalacion.caja_bitmap_la112.Image)
         Dim ImageG As Graphics = Graphics.FromImage(original) 'genera la hoja de dibujo para poder dibujar sobre la imagen
         ' DrawImage maps the picture's upper-left, upper-right and lower-left corners to these
         ' three points and infers the fourth, so the picture can be rotated or skewed.
@@ -352,10 +352,10 @@ Partial Public Class obvobex
             puntoaux(2).X = parlant(i).p3.X
             puntoaux(2).Y = parlant(i).p3.Y
 
-            ImageG.DrawImage(oklm, puntoaux)
+            ImageG.DrawImage(imagen_caja, puntoaux)
         Next
         ImageG.Dispose()
-        oklm.Dispose()
+        imagen_caja.Dispose()
         Dim anterior As Image = recipiente.Image
         recipiente.Image = original
         If anterior IsNot Nothing AndAlso anterior IsNot instalacion.fondo_instalacion.Image Then anterior.Dispose()

@@ -272,17 +272,13 @@ Partial Public Class obvobex
         ' are not drawn over.
         Dim cajita_x_zoom As Bitmap = New Bitmap(cajita_x_original) 'las hago bitmap para poder modificar la imagen
         If True Then
-            Dim anterior_x As Image = barrax_instalacion.Image
-            barrax_instalacion.Image = cajita_x_zoom
-            If anterior_x IsNot Nothing AndAlso anterior_x IsNot cajita_x_original Then anterior_x.Dispose()
+            cambia_imagen(barrax_instalacion, cajita_x_zoom, cajita_x_original)
         End If
 
         Dim cajita_y_original As Image = instalacion.barrayrespaldo.Image 'Aqui cargo la imagen original desde la bodega 
         Dim cajita_y_zoom As Bitmap = New Bitmap(cajita_y_original) 'las hago bitmap para poder modificar la imagen
         If True Then
-            Dim anterior_y As Image = barray_instalacion.Image
-            barray_instalacion.Image = cajita_y_zoom
-            If anterior_y IsNot Nothing AndAlso anterior_y IsNot cajita_y_original Then anterior_y.Dispose()
+            cambia_imagen(barray_instalacion, cajita_y_zoom, cajita_y_original)
         End If
 
         Dim bx As Bitmap = barrax_instalacion.Image
@@ -356,9 +352,7 @@ Partial Public Class obvobex
         Next
         ImageG.Dispose()
         imagen_caja.Dispose()
-        Dim anterior As Image = recipiente.Image
-        recipiente.Image = original
-        If anterior IsNot Nothing AndAlso anterior IsNot instalacion.fondo_instalacion.Image Then anterior.Dispose()
+        cambia_imagen(recipiente, original, instalacion.fondo_instalacion.Image)
     End Sub
     Public Sub actualizaydibuja_instalacion()
 

@@ -8,9 +8,7 @@ Partial Public Class obvobex
         ' The picture box gets a new Bitmap copy of the stored image on every call, so nothing
         ' drawn on the displayed copy reaches bodega.memoriavisual.Image.
         Dim test As New Bitmap(imagen)
-        Dim imagen_anterior As Image = PictureBox1.Image
-        PictureBox1.Image = test
-        If imagen_anterior IsNot Nothing Then imagen_anterior.Dispose()
+        cambia_imagen(PictureBox1, test)
 
         ' Index 0 is never used. mic(1) through mic(10) must all exist, even those with estado
         ' False, because points are computed for all ten.

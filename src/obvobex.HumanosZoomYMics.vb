@@ -324,9 +324,7 @@ Partial Public Class obvobex
         ' stay on the image.
         Dim imagen_db As Image = bodega.respaldo_db.Image
         Dim bmp_db As New Bitmap(imagen_db)
-        Dim imagen_anterior As Image = rejilla_db.Image
-        rejilla_db.Image = bmp_db
-        If imagen_anterior IsNot Nothing AndAlso imagen_anterior IsNot imagen_db Then imagen_anterior.Dispose()
+        cambia_imagen(rejilla_db, bmp_db, imagen_db)
 
         Dim bmp As Bitmap
 

@@ -269,14 +269,10 @@ Partial Public Class obvobex
         img = bodega.PictureBox7.Image
         ' Copies are drawn on so the images held by bodega stay unchanged.
         bmp3 = New Bitmap(img)
-        Dim vertical_anterior As Image = Me.PictureBox7.Image
-        Me.PictureBox7.Image = bmp3
-        If vertical_anterior IsNot Nothing Then vertical_anterior.Dispose()
+        cambia_imagen(Me.PictureBox7, bmp3)
         img2 = bodega.PictureBox6.Image
         bmp_caja = New Bitmap(img2)
-        Dim horizontal_anterior As Image = Me.PictureBox6.Image
-        Me.PictureBox6.Image = bmp_caja
-        If horizontal_anterior IsNot Nothing Then horizontal_anterior.Dispose()
+        cambia_imagen(Me.PictureBox6, bmp_caja)
         Dim ar As Single
         Dim an As Single
 

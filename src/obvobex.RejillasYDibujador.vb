@@ -285,9 +285,7 @@ Partial Public Class obvobex
         End If
         dibujador_en_cancha.DrawImage(cancha, 0, 0)
         dibujador_en_cancha.Dispose()
-        Dim cancha_anterior As Image = PictureBox1.Image
-        PictureBox1.Image = cancha
-        If cancha_anterior IsNot Nothing Then cancha_anterior.Dispose()
+        cambia_imagen(PictureBox1, cancha)
     End Sub
 
     ''' <summary>
@@ -451,9 +449,17 @@ Partial Public Class obvobex
     Public Sub borrar_instalacion()
         Dim imagen_borrar As Image = bodega.borrador_instalacion.Image
         Dim bitmap_borrado As New Bitmap(imagen_borrar)
-        Dim anterior As Image = PictureBox8.Image
-        PictureBox8.Image = bitmap_borrado
-        If anterior IsNot Nothing Then anterior.Dispose()
+        cambia_imagen(PictureBox8, bitmap_borrado)
+    End Sub
+
+    ''' <summary>
+    ''' Shows imagen in caja and frees the image it replaces, unless that one is conserva, a
+    ''' template the caller still copies from.
+    ''' </summary>
+    Private Sub cambia_imagen(ByVal caja As PictureBox, ByVal imagen As Image, Optional ByVal conserva As Image = Nothing)
+        Dim anterior As Image = caja.Image
+        caja.Image = imagen
+        If anterior IsNot Nothing AndAlso anterior IsNot conserva Then anterior.Dispose()
     End Sub
 
     ''' <summary>

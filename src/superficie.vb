@@ -31,7 +31,7 @@ Public Class superficie
         Dim i As Integer
         For i = 0 To numero_de_pasos
             punto(i).x = p1.x + (i * ancho_de_division * Math.Sign(p2.x - p1.x))
-            punto(i).y = (m * (p1.x + ((i) * ancho_de_division * Math.Sign(p2.x - p1.x)))) + c + alto_del_publico
+            punto(i).y = (m * punto(i).x) + c + alto_del_publico
         Next
         punto_final.x = p2.x
         punto_final.y = p2.y + alto_del_publico

@@ -136,21 +136,21 @@ Public Class Modelos
         subModel(SB).respuesta(5) = -6.35962
         subModel(SB).respuesta(6) = -2.90512
         subModel(SB).respuesta(7) = -0.47479
-        subModel(SB).respuesta(9) = -1.07354
-        subModel(SB).respuesta(10) = -0.93657
-        subModel(SB).respuesta(11) = -1.88726
-        subModel(SB).respuesta(12) = -2.22435
-        subModel(SB).respuesta(13) = -0.90551
-        subModel(SB).respuesta(14) = -1.36559
-        subModel(SB).respuesta(15) = -0.40698
-        subModel(SB).respuesta(16) = 0
-        subModel(SB).respuesta(17) = -1.86173
-        subModel(SB).respuesta(18) = -6.96702
-        subModel(SB).respuesta(19) = -3.04562
-        ' Past slot 19 the response falls by 3 per slot, so slot 20 is -6.04562 and slot 31 is
-        ' -39.04562.
-        For i = 20 To 31
-            subModel(SB).respuesta(i) = subModel(SB).respuesta(19) - 3 * (i - 19)
+        subModel(SB).respuesta(8) = -1.07354
+        subModel(SB).respuesta(9) = -0.93657
+        subModel(SB).respuesta(10) = -1.88726
+        subModel(SB).respuesta(11) = -2.22435
+        subModel(SB).respuesta(12) = -0.90551
+        subModel(SB).respuesta(13) = -1.36559
+        subModel(SB).respuesta(14) = -0.40698
+        subModel(SB).respuesta(15) = 0
+        subModel(SB).respuesta(16) = -1.86173
+        subModel(SB).respuesta(17) = -6.96702
+        subModel(SB).respuesta(18) = -3.04562
+        ' Past slot 18 the response falls by 3 per slot, so slot 19 is -6.04562 and slot 31 is
+        ' -42.04562.
+        For i = 19 To 31
+            subModel(SB).respuesta(i) = subModel(SB).respuesta(18) - 3 * (i - 18)
         Next
     End Sub
 

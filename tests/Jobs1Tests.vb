@@ -93,6 +93,9 @@ Public Class Jobs1Tests
         Try
             f.elije_modelo_de_array.Text = "Zalvaria LA-108a + SB-118"
             Assert.Equal(f.line_array.speaker(6).imagen.ubicacion.Y, Val(f.coordenaday(6).Text), 1)
+            For banda = 1 To 18
+                Assert.Equal(f.sb118a.reductor.reduccion(1, banda, 0), f.line_array.modelSub.respuesta(banda), 5)
+            Next
             f.ComboSubPropio.SelectedIndex = 2
             Assert.Equal(f.line_array.speaker(6).imagen.ubicacion.Y, Val(f.coordenaday(6).Text), 1)
             f.numerodeclusters.Value = 8

@@ -3,7 +3,7 @@ Partial Public Class obvobex
 
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
 
-        Dim A, B, C, D As Double '(Ax+By+c=0 es la forma de una recta)
+        Dim A, B, C, D, t As Double '(Ax+By+c=0 es la forma de una recta)
         Dim d2 As Double ' distancia lapiz-recta
         Dim i As Integer ' acumulador
         Dim distanciamenor As Double
@@ -177,14 +177,18 @@ Partial Public Class obvobex
                     B = y2 - A * x2
                     D = A * x_cursor - y_cursor + B
                     C = Math.Sqrt(A * A + 1)
-                    ' Distance from the cursor to the whole infinite line through both ends, |A·x
-                    ' − y + B| / √(A² + 1), not to the segment. Example: a line from (0,0) to
-                    ' (2,2) gives A = 1 and B = 0, and a cursor at (2,0) gives d2 = 2/√2 ≈ 1.41.
+                    ' Distance from the cursor to the line through both ends, |A·x − y + B| /
+                    ' √(A² + 1). Example: a line from (0,0) to (2,2) gives A = 1 and B = 0, and a
+                    ' cursor at (2,0) gives d2 = 2/√2 ≈ 1.41.
                     d2 = Math.Abs(D) / C
                     If x2 = x1 Then
                         ' RECTA VERTICAL
                         d2 = Math.Abs(x_cursor - x1)
                     End If
+                    ' Where the cursor falls beyond an end, the distance is to that end.
+                    t = ((x_cursor - x1) * (x2 - x1) + (y_cursor - y1) * (y2 - y1)) / ((x2 - x1) ^ 2 + (y2 - y1) ^ 2)
+                    If t < 0 Then d2 = Math.Sqrt((x_cursor - x1) ^ 2 + (y_cursor - y1) ^ 2)
+                    If t > 1 Then d2 = Math.Sqrt((x_cursor - x2) ^ 2 + (y_cursor - y2) ^ 2)
                     ' debe reemplazar el valor y el indicador en el objeto elegido
 
                     Me.linea(i).distancia = d2
@@ -217,6 +221,9 @@ Partial Public Class obvobex
                         ' RECTA VERTICAL
                         d2 = Math.Abs(x_cursor - x1)
                     End If
+                    t = ((x_cursor - x1) * (x2 - x1) + (y_cursor - y1) * (y2 - y1)) / ((x2 - x1) ^ 2 + (y2 - y1) ^ 2)
+                    If t < 0 Then d2 = Math.Sqrt((x_cursor - x1) ^ 2 + (y_cursor - y1) ^ 2)
+                    If t > 1 Then d2 = Math.Sqrt((x_cursor - x2) ^ 2 + (y_cursor - y2) ^ 2)
 
                     ' debe reemplazar el valor y el indicador en el objeto elegido
 

@@ -258,6 +258,17 @@ Public Class Jobs2Tests
             Assert.Equal(0, Tinta(f.PictureBox1.Image, New Rectangle(326, 70, 10, 18)))
             f.Button4.PerformClick()
             Assert.Equal(0, f.numerodesuperficies)
+            ' Near a person and on a surface's far extension, the person is nearer.
+            f.x1_superficie.Value = 2 : f.y1_superficie.Value = 2 : f.x2_superficie.Value = 10 : f.y2_superficie.Value = 2
+            f.Button3.PerformClick()
+            f.dibujahumano.PerformClick()
+            Trazo(f, CInt(f.ordenada(30)), CInt(f.absisa(0.5)), CInt(f.ordenada(30)), CInt(f.absisa(0.5)))
+            Dim n = f.numero_de_humanos
+            f.borrar.PerformClick()
+            Dim px = CInt(f.ordenada(f.humano(n).corazon.x)), py = CInt(f.absisa(2.1))
+            Trazo(f, px, py, px, py)
+            Assert.False(f.humano(n).estado)
+            Assert.Equal(1, f.numerodesuperficies)
         Finally
             Programa.Cerrar(f)
         End Try

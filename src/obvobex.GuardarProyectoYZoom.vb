@@ -563,10 +563,10 @@ Partial Public Class obvobex
         End If
 
         ' Clamping may have shifted the view, so the anchor pixel can now show a different point.
-        ' These boxes receive the point actually under it, turned into text with the current
-        ' culture.
-        Me.xinmediato.Text = (factorxf / 10 / factorzoom) + xizquierdo
-        Me.yinmediato.Text = ((PictureBox1.Height - factoryf) / ((10 * factorzoom))) + yabajo
+        ' These boxes receive the point actually under it, in the unit shown and with a dot as
+        ' the decimal mark, as the mouse readout writes it.
+        Me.xinmediato.Text = Replace(((factorxf / 10 / factorzoom) + xizquierdo) / unidad_de_medida, ",", ".")
+        Me.yinmediato.Text = Replace((((PictureBox1.Height - factoryf) / ((10 * factorzoom))) + yabajo) / unidad_de_medida, ",", ".")
 
         DIBUJADOR(False)
         actualizarejillas()
@@ -630,8 +630,8 @@ Partial Public Class obvobex
     Private Sub zoomout()
         'coloca los valores actuales de las cajas de texto
 
-        Dim midecimalc As Double = Val(xinmediato.Text)
-        Dim midecimalf As Double = Val(yinmediato.Text)
+        Dim midecimalc As Double = Val(xinmediato.Text) * unidad_de_medida
+        Dim midecimalf As Double = Val(yinmediato.Text) * unidad_de_medida
 
         Dim centrox1 As Double
         Dim centrox2 As Double
@@ -736,8 +736,8 @@ Partial Public Class obvobex
         End If
 
         ' As in zoomin2, this writes the point under the anchor pixel after clamping.
-        Me.xinmediato.Text = (factorxf / 10 / factorzoom) + xizquierdo
-        Me.yinmediato.Text = ((PictureBox1.Height - factoryf) / ((10 * factorzoom))) + yabajo
+        Me.xinmediato.Text = Replace(((factorxf / 10 / factorzoom) + xizquierdo) / unidad_de_medida, ",", ".")
+        Me.yinmediato.Text = Replace((((PictureBox1.Height - factoryf) / ((10 * factorzoom))) + yabajo) / unidad_de_medida, ",", ".")
 
         DIBUJADOR(False)
         actualizarejillas()

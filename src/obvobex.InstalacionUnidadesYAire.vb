@@ -436,8 +436,8 @@ Partial Public Class obvobex
         controles_deshabilitados = False
         actualizarcoordenadas_array()
 
-        xmemoria.Text = Val(xmemoria.Text) * unidad_anterior / unidad_de_medida
-        ymemoria.Text = Val(ymemoria.Text) * unidad_anterior / unidad_de_medida
+        xmemoria.Text = Replace(Val(xmemoria.Text) * unidad_anterior / unidad_de_medida, ",", ".")
+        ymemoria.Text = Replace(Val(ymemoria.Text) * unidad_anterior / unidad_de_medida, ",", ".")
 
         xinmediato.Text = ""
         yinmediato.Text = ""

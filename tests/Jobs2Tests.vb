@@ -315,6 +315,7 @@ Public Class Jobs2Tests
     <Fact>
     Public Sub Navigation_readout_memory_point_drag_wheel_and_keys()
         Dim f = Programa.Abrir()
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
         Try
             Raton(f.PictureBox1, "MouseEnter")
             Raton(f.PictureBox1, "MouseMove", 250, 100)
@@ -328,15 +329,24 @@ Public Class Jobs2Tests
             BotonIzquierdo(False)
             Assert.Equal(-5.0, f.xizquierdo, 6)
             Assert.True(Distintos(regla, f.barrax.Image) > 0)
-            Raton(f.PictureBox1, "MouseMove", 250, 100)
+            ' With a decimal comma the readout still reads back whole, and in feet as feet.
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+            Raton(f.PictureBox1, "MouseMove", 255, 100)
             Raton(f, "MouseWheel", 0, 0, 120)
             Assert.Equal(50 / 45, f.factorzoom, 6)
-            Assert.Equal(250.0, f.ordenada(f.xahora), 6)
+            Assert.Equal(255.0, f.ordenada(f.xahora), 6)
             Tecla(f.PictureBox1, Keys.I)
             Assert.Equal(40.0, f.ancho)
             Tecla(f.PictureBox1, Keys.O)
             Assert.Equal(45.0, f.ancho)
+            Assert.Equal(20.5 - 22.5, f.xizquierdo, 6)
+            f.CheckBox19.Checked = True
+            Assert.Equal(25 / 0.3048, Val(f.xmemoria.Text), 2)
+            Raton(f.PictureBox1, "MouseMove", 255, 100)
+            Tecla(f.PictureBox1, Keys.O)
+            Assert.Equal(f.xahora - 25, f.xizquierdo, 1)
         Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
             BotonIzquierdo(False)
             Programa.Cerrar(f)
         End Try
